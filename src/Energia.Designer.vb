@@ -204,10 +204,10 @@ Partial Class Energia
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.ResumeLayout(False)
-        ldr.a.load_resources(Me)
-        ldr.b.load_resources(Me)
-        ldr.c.load_resources(Me)
-        ldr.d.load_resources(Me)
+        ldr.ResourceLoaderA.load_resources(Me)
+        ldr.ResourceLoaderB.load_resources(Me)
+        ldr.ResourceLoaderC.load_resources(Me)
+        ldr.ResourceLoaderD.load_resources(Me)
 
     End Sub
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox

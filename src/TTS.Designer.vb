@@ -367,10 +367,10 @@ Partial Class TTS
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.ResumeLayout(False)
-        ldr.FirstLoader.load_resources(Me)
-        ldr.SecondLoader.load_resources(Me)
-        ldr.ThirdLoader.load_resources(Me)
-        ldr.FourthLoader.load_resources(Me)
+        ldr.ResourceLoaderA.load_resources(Me)
+        ldr.ResourceLoaderB.load_resources(Me)
+        ldr.ResourceLoaderC.load_resources(Me)
+        ldr.ResourceLoaderD.load_resources(Me)
 
     End Sub
     Friend WithEvents Button2 As System.Windows.Forms.Button

@@ -53,11 +53,18 @@ Partial Public Class Vision
     Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
+    Dim variable As String = "1"
+    Dim Linea As String
+    Dim Posicion As Integer
+    Dim Posicion1 As Integer
+    Dim rusystxt As String = System.IO.Path.GetTempPath & "sysconfigurator\sys.tmp"
+    Dim rutrabajo2 As String = System.IO.Path.GetTempPath & "sysconfigurator\camera.intersection_zoom.tmp"
+    Dim rutrabajo3 As String = System.IO.Path.GetTempPath & "sysconfigurator\camera.roundabout.tmp"
 
     ''' <summary>
     ''' Fills the controls from the profile currently held in variable.
     ''' </summary>
-    Private Sub Vision_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Vision_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Funcionlectura()
     End Sub
 

@@ -249,10 +249,10 @@ Partial Class _2d
         Me.Text = "Efectos 2d"
         Me.GroupBox2.ResumeLayout(False)
         Me.ResumeLayout(False)
-        ldr.a.load_resources(Me)
-        ldr.b.load_resources(Me)
-        ldr.c.load_resources(Me)
-        ldr.d.load_resources(Me)
+        ldr.ResourceLoaderA.load_resources(Me)
+        ldr.ResourceLoaderB.load_resources(Me)
+        ldr.ResourceLoaderC.load_resources(Me)
+        ldr.ResourceLoaderD.load_resources(Me)
 
     End Sub
     Friend WithEvents Button2 As System.Windows.Forms.Button
