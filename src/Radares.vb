@@ -781,11 +781,15 @@ salir:
                     Posicion = InStr(Linea, "approach_beep_sound=", CompareMethod.Text)
                     If Posicion <> 0 Then
                         Posicion1 = InStr(Linea, "approach_beep_sound=" & Chr(34), CompareMethod.Text)
-                        ' The cut always starts 21 characters in, one past the 20-character key,
-                        ' so it expects an opening quote: approach_beep_sound="!ding" yields
-                        ' "!ding". The value ends before the last quote on the line.
-                        Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                        ' A quoted value starts 21 characters in, one past the 20-character key
+                        ' and its quote, and ends before the last quote: approach_beep_sound="!ding"
+                        ' yields "!ding". An unquoted value is the rest of the line.
+                        If Posicion1 <> 0 Then
+                            Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
+                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                        Else
+                            Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 20)
+                        End If
                         ComboBox10.Text = Linea
                         CheckBox10.Checked = True
 
@@ -1032,10 +1036,13 @@ salir:
                     Posicion = InStr(Linea, "approach_beep_sound=", CompareMethod.Text)
                     If Posicion <> 0 Then
                         Posicion1 = InStr(Linea, "approach_beep_sound=" & Chr(34), CompareMethod.Text)
-                        ' Same fixed 21-character cut as in the category-file branch, so the base
-                        ' value is also expected in quotes.
-                        Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                        ' Same cuts as in the category-file branch.
+                        If Posicion1 <> 0 Then
+                            Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
+                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                        Else
+                            Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 20)
+                        End If
                         ComboBox10.Text = Linea
                         CheckBox10.Checked = True
 
@@ -2106,7 +2113,7 @@ Salir:
             Label12.Text = "More similar option in the " & Chr(34) & "Warnings" & Chr(34) & " and " & Chr(34) & "Sound" & Chr(34) & " sections"
 
             Label2.Text = "Radar editing"
-            ComboBox0.Text = "Fixed camera"
+            ComboBox0.Text = "Fixec camera"
             ComboBox0.Items.Add("Fixec camera")
             ComboBox0.Items.Add("Radar camouflage")
             ComboBox0.Items.Add("Trafic light and speed radar")

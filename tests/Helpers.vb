@@ -46,6 +46,36 @@ Module Helpers
         CType(Ctl(f, name), CheckBox).Checked = value
     End Sub
 
+    ' Picks an item of a list the way a user does, with the list focused.
+    Public Sub Choose(ByVal f As Form, ByVal name As String, ByVal index As Integer)
+        Dim list As ComboBox = CType(Ctl(f, name), ComboBox)
+        f.Activate()
+        list.Focus()
+        Application.DoEvents()
+        If Not list.Focused Then Throw New Exception(name & " took no focus")
+        list.SelectedIndex = index
+        Application.DoEvents()
+    End Sub
+
+    ' Answers every message box a form shows, as a user pressing OK, and counts them.
+    Public Messages As Integer
+    Private Answerer As Timer
+
+    Public Sub AnswerMessages()
+        Messages = 0
+        If Answerer IsNot Nothing Then Return
+        Answerer = New Timer() With {.Interval = 50}
+        AddHandler Answerer.Tick, Sub()
+                                      For Each box As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                          If box.Modal Then
+                                              Messages += 1
+                                              box.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        Answerer.Start()
+    End Sub
+
     Public Sub Accept(ByVal f As Form, Optional ByVal button As String = "Button2")
         CType(Ctl(f, button), Button).PerformClick()
         Application.DoEvents()
