@@ -26,8 +26,8 @@ Module SettingsTests
 
     ' An unticked key is left out; a fragment holding only its header is removed.
     Public Sub UntickedKeysAreLeftOutAndAnEmptyFragmentRemoved()
-        WriteTmp("sys.tmp", Lines("[power]", "backlight_day='80'", "[2d]", "maxcarsize='60'", "[route]", "offroad_speed='40'"))
-        For Each form As String() In {New String() {"Energia", "CheckBox1", "power.tmp"}, New String() {"_2d", "CheckBox3", "2d.tmp"}, New String() {"Ruta", "CheckBox9", "route.tmp"}}
+        WriteTmp("sys.tmp", Lines("[power]", "backlight_day='80'", "[2d]", "maxcarsize='60'", "[route]", "offroad_speed='40'", "[tts]", "tts_buffer='1'"))
+        For Each form As String() In {New String() {"Energia", "CheckBox1", "power.tmp"}, New String() {"_2d", "CheckBox3", "2d.tmp"}, New String() {"Ruta", "CheckBox9", "route.tmp"}, New String() {"TTS", "CheckBox1", "tts.tmp"}}
             Dim f As Form = Open(form(0))
             Same(True, Ticked(f, form(1)), form(0))
             Tick(f, form(1), False)
