@@ -11,6 +11,13 @@ Module Helpers
         SysConfigurator.Principal.Preparar(New String() {})
     End Sub
 
+    Public ReadOnly Q As String = Chr(34)
+
+    ' The lines of a file as the forms write them, with ' standing for a double quote.
+    Public Function Lines(ParamArray text() As String) As String
+        Return String.Join(Environment.NewLine, text).Replace("'", Q) & Environment.NewLine
+    End Function
+
     Public Sub WriteTmp(ByVal name As String, ByVal text As String)
         File.WriteAllText(Path.GetTempPath() & "sysconfigurator\" & name, text)
     End Sub

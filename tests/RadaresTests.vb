@@ -1,12 +1,6 @@
 ' Radares: [speedcam] in speedcam.tmp, each camera category in speedcam_category..N.tmp, the
 ' language file and the warning files.
 Module RadaresTests
-    Private ReadOnly Q As String = Chr(34)
-
-    Private Function Lines(ParamArray text() As String) As String
-        Return String.Join(Environment.NewLine, text).Replace("'", Q) & Environment.NewLine
-    End Function
-
     Private ReadOnly Sys As String = Lines("[speedcam]", "Speedcam_max_angle='15'", "Speedcam_snap_distance=300", ";Speedcam_max_lookahead='500'",
         "[speedcam_category:0]", "activated_spoken_type=speech", "activated_speech='Radar'", "approach_beep_sound=!ding",
         "[speedcam_category:10]", "overspeed_spoken_type=speech",

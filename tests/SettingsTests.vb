@@ -1,12 +1,6 @@
 ' Energia, _2d, Ruta and Rutas: values read from sys.tmp or the form's own fragment, and the
 ' fragment written by the accept button.
 Module SettingsTests
-    Private ReadOnly Q As String = Chr(34)
-
-    Private Function Lines(ParamArray text() As String) As String
-        Return String.Join(Environment.NewLine, text).Replace("'", Q) & Environment.NewLine
-    End Function
-
     Public Sub EnergiaRoundTrip()
         WriteTmp("sys.tmp", Lines("[power]", "backlight_day='80'", "backlight_night=30", "powermgm_state=0", ";powermgm_state='1'", "skip_suspend_process_all='1'"))
         Dim f As Form = Open("Energia")

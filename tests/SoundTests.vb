@@ -1,11 +1,5 @@
 ' Sonido's four sound sections and TTS's [tts] section.
 Module SoundTests
-    Private ReadOnly Q As String = Chr(34)
-
-    Private Function Lines(ParamArray text() As String) As String
-        Return String.Join(Environment.NewLine, text).Replace("'", Q) & Environment.NewLine
-    End Function
-
     Public Sub SonidoRoundTrip()
         WriteTmp("sys.tmp", Lines("[sound]", "sound_muted='0'", "os_muted=1", "queue_length='300'", ";voice_volume='50'", "tts_volume=80",
             "[sound.announcer]", "gps_signal_lost='1'", "[sound.speech]", "delay_msec_between_speeches=500",

@@ -1,12 +1,6 @@
 ' Vision: the camera chosen in ComboBox0 in camera<N>.tmp, and the intersection zoom and
 ' roundabout sections in their own files.
 Module VisionTests
-    Private ReadOnly Q As String = Chr(34)
-
-    Private Function Lines(ParamArray text() As String) As String
-        Return String.Join(Environment.NewLine, text).Replace("'", Q) & Environment.NewLine
-    End Function
-
     Public Sub VisionRoundTrip()
         WriteTmp("sys.tmp", Lines("[camera11]", "maxdistance='999'", "[camera1]", "maxdistance='600'", "minzoom2d=40", ";maxzoom2d='250'", "speedzoom='1'",
             "[camera2]", "maxdistance='700'", "overview_enabled=0",
