@@ -45,7 +45,7 @@ Public Class Energia
                         ' The value then runs to the last quote, so backlight_day="80" yields 80.
                         ' Without quotes, the whole rest of the line is taken.
                         Linea = Mid(Linea, InStrRev(Linea, "backlight_day=" & Chr(34)) + 15)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                        If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "backlight_day=") + 14)
                     End If
@@ -69,7 +69,7 @@ Public Class Energia
                     Posicion1 = InStr(Linea, "backlight_night=" & Chr(34))
                     If Not Posicion1 = 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "backlight_night=" & Chr(34)) + 17)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                        If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "backlight_night=") + 16)
                     End If
@@ -91,7 +91,7 @@ Public Class Energia
                     Posicion1 = InStr(Linea, "powermgm_state=" & Chr(34))
                     If Not Posicion1 = 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "powermgm_state=" & Chr(34)) + 16)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                        If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "powermgm_state=") + 15)
                     End If
@@ -115,7 +115,7 @@ Public Class Energia
                     Posicion1 = InStr(Linea, "skip_suspend_process_all=" & Chr(34))
                     If Not Posicion1 = 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "skip_suspend_process_all=" & Chr(34)) + 26)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                        If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "skip_suspend_process_all=") + 25)
                     End If

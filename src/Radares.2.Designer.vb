@@ -267,13 +267,13 @@ Partial Class Radares
         '
         'ComboBox0
         '
-        Me.ComboBox0.AutoCompleteCustomSource.AddRange(New String() {"Radar fijo", "Radar camuflado", "Radar de semáforo", "Inicio de tramo controlado", "Radar de semáforo", "Radar de túnel", "Radar dudoso", "Posible control de alcoholemia", "Punto de circulación peligroso", "Panel informativo", "Radar fijo de velocidad variable", "Radar camuflado de velocidad variable"})
+        Me.ComboBox0.AutoCompleteCustomSource.AddRange(New String() {"Radar fijo", "Radar camuflado", "Radar de semáforo", "Inicio de tramo controlado", "Radar semáforo", "Radar de túnel", "Radar dudoso", "Posible control de alcoholemia", "Punto de circulación peligroso", "Panel informativo", "Radar fijo de velocidad variable", "Radar camuflado de velocidad variable"})
         Me.ComboBox0.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox0.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.ComboBox0.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox0.ForeColor = System.Drawing.Color.Purple
         Me.ComboBox0.FormattingEnabled = True
-        Me.ComboBox0.Items.AddRange(New Object() {"Radar fijo", "Radar camuflado", "Radar de semáforo", "Inicio de tramo controlado", "Radar de semáforo", "Radar de túnel", "Radar dudoso", "Posible control de alcoholemia", "Punto de circulación peligroso", "Panel informativo", "Radar fijo de velocidad variable", "Radar camuflado de velocidad variable"})
+        Me.ComboBox0.Items.AddRange(New Object() {"Radar fijo", "Radar camuflado", "Radar de semáforo", "Inicio de tramo controlado", "Radar semáforo", "Radar de túnel", "Radar dudoso", "Posible control de alcoholemia", "Punto de circulación peligroso", "Panel informativo", "Radar fijo de velocidad variable", "Radar camuflado de velocidad variable"})
         Me.ComboBox0.Location = New System.Drawing.Point(15, 50)
         Me.ComboBox0.Name = "ComboBox0"
         Me.ComboBox0.Size = New System.Drawing.Size(317, 24)

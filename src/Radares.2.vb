@@ -85,9 +85,8 @@ Public Class Radares
                     ' 19-character name plus the opening quote end at 20. Mid from 21 gives 10"
                     ' and the next line drops the closing quote to leave 10.
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_max_angle=" & Chr(34)) + 20)
-                    ' If the value has no closing quote, InStrRev returns 0 and the length becomes
-                    ' -1, which Mid rejects with an ArgumentException.
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    ' A value with no closing quote keeps the rest of the line.
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     ' Without quotes the rest of the line after the 19-character name is taken as
                     ' it stands, trailing spaces included.
@@ -140,7 +139,7 @@ Public Class Radares
                 Posicion1 = InStr(Linea, "Speedcam_snap_distance=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_snap_distance=" & Chr(34)) + 24)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_snap_distance=") + 23)
                 End If
@@ -189,7 +188,7 @@ Public Class Radares
                 Posicion1 = InStr(Linea, "Speedcam_max_lookahead=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_max_lookahead=" & Chr(34)) + 24)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_max_lookahead=") + 23)
                 End If
@@ -238,7 +237,7 @@ Public Class Radares
                 Posicion1 = InStr(Linea, "Speedcam_maxdistance_from_road=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_maxdistance_from_road=" & Chr(34)) + 32)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "Speedcam_maxdistance_from_road=") + 31)
                 End If
@@ -303,7 +302,7 @@ seguir1:
                     variable = 2
                 Case "Inicio de tramo controlado"
                     variable = 3
-                Case "Radar de semáforo"
+                Case "Radar semáforo"
                     variable = 4
                 Case "Radar de túnel"
                     variable = 5
@@ -471,7 +470,7 @@ seguir:
                 Posicion1 = InStr(Linea, "activated_spoken_type=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=" & Chr(34)) + 23)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=") + 22)
                 End If
@@ -511,7 +510,7 @@ seguir:
                 Posicion1 = InStr(Linea, "approach_beep_spoken_type=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=" & Chr(34)) + 27)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=") + 26)
                 End If
@@ -549,7 +548,7 @@ seguir:
                 Posicion1 = InStr(Linea, "activated_min_speech_repeat_delay=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=" & Chr(34)) + 35)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=") + 34)
                 End If
@@ -589,7 +588,7 @@ seguir:
                 Posicion1 = InStr(Linea, "activated_speech=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_speech=" & Chr(34)) + 18)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_speech=") + 17)
                 End If
@@ -628,7 +627,7 @@ seguir:
                     ' the key's start lands on the first value character even though the search
                     ' here omits the quote.
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=") + 21)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=") + 20)
                 End If
@@ -695,7 +694,7 @@ seguir1:
                 Posicion1 = InStr(Linea, "activated_spoken_type=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=" & Chr(34)) + 23)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=") + 22)
                 End If
@@ -749,7 +748,7 @@ seguir1:
                 Posicion1 = InStr(Linea, "approach_beep_spoken_type=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=" & Chr(34)) + 27)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=") + 26)
                 End If
@@ -802,7 +801,7 @@ seguir1:
                 Posicion1 = InStr(Linea, "activated_min_speech_repeat_delay=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=" & Chr(34)) + 35)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=") + 34)
                 End If
@@ -855,7 +854,7 @@ seguir1:
                 Posicion1 = InStr(Linea, "activated_speech=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "activated_speech=" & Chr(34)) + 18)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "activated_speech=") + 17)
                 End If
@@ -905,7 +904,7 @@ seguir1:
                 Posicion1 = InStr(Linea, "approach_beep_sound=" & Chr(34))
                 If Not Posicion1 = 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=") + 21)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
+                    If InStrRev(Linea, Chr(34)) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=") + 20)
                 End If
@@ -1025,6 +1024,7 @@ seguir1:
             CheckBox10.Checked = True
             ComboBox10.Text = "!proxi"
             'Escribimos en todos los ficheros variables
+            Dim mostrada As String = variable
             For j As Integer = 1 To 12
 
                 ' Each category gets its own name as the spoken text. The options ticked above are
@@ -1081,9 +1081,9 @@ seguir1:
                         funcionescritura()
                 End Select
             Next
+            variable = mostrada
 
-            ' The loop leaves variable at "11". This Select resets only ComboBox9's text to match
-            ' ComboBox0, not variable.
+            ' This Select resets ComboBox9's text to match ComboBox0.
             Select Case ComboBox0.Text
                 Case "Radar fijo"
                     ComboBox9.Text = "Radar fijo"
@@ -1093,7 +1093,7 @@ seguir1:
                     ComboBox9.Text = "Radar de semáforo"
                 Case "Inicio de tramo controlado"
                     ComboBox9.Text = "Inicio de tramo controlado"
-                Case "Radar de semáforo"
+                Case "Radar semáforo"
                     ComboBox9.Text = "Radar de semáforo"
                 Case "Radar de túnel"
                     ComboBox9.Text = "Radar de túnel"

@@ -665,7 +665,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=", -1, CompareMethod.Text) + 22)
                         End If
@@ -697,7 +697,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 27)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=", -1, CompareMethod.Text) + 26)
                         End If
@@ -724,7 +724,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=" & Chr(34), -1, CompareMethod.Text) + 35)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=", -1, CompareMethod.Text) + 34)
                         End If
@@ -757,7 +757,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_speech=" & Chr(34), -1, CompareMethod.Text) + 18)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_speech=", -1, CompareMethod.Text) + 17)
                         End If
@@ -786,7 +786,7 @@ salir:
                         ' yields "!ding". An unquoted value is the rest of the line.
                         If Posicion1 <> 0 Then
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 20)
                         End If
@@ -819,7 +819,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "overspeed_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "overspeed_spoken_type=", -1, CompareMethod.Text) + 22)
                         End If
@@ -881,7 +881,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_spoken_type=", -1, CompareMethod.Text) + 22)
                         End If
@@ -919,7 +919,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 27)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_spoken_type=", -1, CompareMethod.Text) + 26)
                         End If
@@ -957,7 +957,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=" & Chr(34), -1, CompareMethod.Text) + 35)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_min_speech_repeat_delay=", -1, CompareMethod.Text) + 34)
                         End If
@@ -1000,7 +1000,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "activated_speech=" & Chr(34), -1, CompareMethod.Text) + 18)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "activated_speech=", -1, CompareMethod.Text) + 17)
                         End If
@@ -1039,7 +1039,7 @@ salir:
                         ' Same cuts as in the category-file branch.
                         If Posicion1 <> 0 Then
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 21)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "approach_beep_sound=", -1, CompareMethod.Text) + 20)
                         End If
@@ -1081,7 +1081,7 @@ salir:
                         If Posicion1 <> 0 Then
 
                             Linea = Mid(Linea, InStrRev(Linea, "overspeed_spoken_type=" & Chr(34), -1, CompareMethod.Text) + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
+                            If InStrRev(Linea, Chr(34), -1, CompareMethod.Text) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, CompareMethod.Text) - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "overspeed_spoken_type=", -1, CompareMethod.Text) + 22)
                         End If
@@ -1395,7 +1395,8 @@ salir:
             ' Index 1 to 12 sets variable to Index minus 1, puts that category's spoken text,
             ' without a final period, into ComboBox9, and saves the category from the shared
             ' controls; every category therefore gets the same boxes and differs only in the
-            ' spoken text.
+            ' spoken text. variable is kept aside and put back after the loop.
+            Dim mostrada As String = variable
             For Index = 1 To 12
                 Select Case Index
                     Case 1
@@ -1473,8 +1474,9 @@ salir:
                         funcionescritura()
                 End Select
             Next
-            ' The loop leaves variable at "11"; this block only changes the spoken text back to
-            ' the one for the category shown in ComboBox0, here with a final period.
+            variable = mostrada
+            ' This block changes the spoken text back to the one for the category shown in
+            ' ComboBox0, here with a final period.
             Select Case ComboBox0.Text
                 Case "Radar fijo"
                     ComboBox9.Text = "Atención. Radar fijo."
@@ -1596,7 +1598,7 @@ salir:
 
                 Case "Trafic dangereaux"
 
-                    ComboBox9.Text = "Attention. ATrafic dangereaux."
+                    ComboBox9.Text = "Attention. Trafic dangereaux."
 
                 Case "Paneaux d'infos"
 
@@ -1997,7 +1999,7 @@ salir:
                     ' Every occurrence in the text gets a leading semicolon; the message then
                     ' tells the user, in the form's language, that the option was switched off in
                     ' the warnings section.
-                    Linea = Linea.Replace("warn_distances=", ";warn_distances=")
+                    Linea = Replace(Linea, "warn_distances=", ";warn_distances=", , , CompareMethod.Text)
                     If Idioma = 5 Then MsgBox("Las instrucciones " & Chr(34) & "Distancia mínima de aviso del radar" & Chr(34) & " y " & Chr(34) & "Máxima búsqueda anticipada del radar" & Chr(34) & " son incompatibles con la instrucción " & Chr(34) & "Avisar a las siguientes distancias" & Chr(34) & " del apartado " & Chr(34) & "Advertencias" & Chr(34) & "." & vbCrLf & vbCrLf & "Esta opción ha sido desmarcada en la sección " & Chr(34) & "Advertencias" & Chr(34) & "", MsgBoxStyle.Information)
                     If Idioma = 0 Then MsgBox("The commands " & Chr(34) & "Minimum distante radar warning" & Chr(34) & " and " & Chr(34) & "Radar maximum lookahead" & Chr(34) & " are incompatible with the command " & Chr(34) & "Notify the following distances" & Chr(34) & " of " & Chr(34) & "Warnings" & Chr(34) & " section." & vbCrLf & vbCrLf & "This option has been unchecked in " & Chr(34) & "Warnings" & Chr(34) & " section", MsgBoxStyle.Information)
                     If Idioma = 1 Then MsgBox("Les commandes " & Chr(34) & "Distance minimale alerte radar" & Chr(34) & " et " & Chr(34) & "Maximum avant radar" & Chr(34) & " sont incompatibles avec le commande " & Chr(34) & "Avertir distances suivantes" & Chr(34) & " de la section " & Chr(34) & "Alertes" & Chr(34) & "." & vbCrLf & vbCrLf & "Cette option a été désactivée dans la section " & Chr(34) & "Alertes" & Chr(34) & "", MsgBoxStyle.Information)
@@ -2248,7 +2250,7 @@ Salir:
         ComboBox10.Items.Add("!vr_activate")
         ComboBox10.Items.Add("!vr_confirm")
         ComboBox10.Items.Add("!vr_deactivate")
-        ComboBox10.Items.Add("!wheelNinguno")
+        ComboBox10.Items.Add("!wheel")
         ComboBox10.Items.Add("!alert1")
         ComboBox10.Items.Add("!alert2")
         ComboBox10.Items.Add("!alert3")

@@ -64,9 +64,14 @@ Public Class Ruta
             If Posicion <> 0 Then
                 ' The key is 11 characters, so +12 also skips the opening quote. For
                 ' route_type="ECO" this leaves ECO" and the next line cuts before the last quote,
-                ' giving ECO.
-                Linea = Mid(Linea, InStrRev(Linea, "route_type=", -1, vbBinaryCompare) + 12)
-                Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                ' giving ECO. A bare value keeps everything after the key.
+                Posicion1 = InStr(Linea, "route_type=" & Chr(34), vbBinaryCompare)
+                If Posicion1 <> 0 Then
+                    Linea = Mid(Linea, InStrRev(Linea, "route_type=", -1, vbBinaryCompare) + 12)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                Else
+                    Linea = Mid(Linea, InStrRev(Linea, "route_type=", -1, vbBinaryCompare) + 11)
+                End If
                 ' The file holds FAST but the list shows RÁPIDO. Button2_Click maps it back, so
                 ' both places must change together.
                 Select Case Linea
@@ -98,7 +103,7 @@ Carga:
                     ' Offset 14 is the 13-character key plus its opening quote. The bare branch
                     ' below uses 13.
                     Linea = Mid(Linea, InStrRev(Linea, "vehicle_type=" & Chr(34), -1, vbBinaryCompare) + 14)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "vehicle_type=", -1, vbBinaryCompare) + 13)
                 End If
@@ -123,7 +128,7 @@ Carga0:
                     ' "correctness=" is 12 characters, so +13 skips the key and the opening quote.
                     ' For example, correctness="95" yields 95.
                     Linea = Mid(Linea, InStrRev(Linea, "correctness=" & Chr(34), -1, vbBinaryCompare) + 13)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "correctness=", -1, vbBinaryCompare) + 12)
                 End If
@@ -147,7 +152,7 @@ Carga00:
                 If Posicion1 <> 0 Then
                     ' The key is 26 characters, so +27 skips the opening quote as well.
                     Linea = Mid(Linea, InStrRev(Linea, "guidance_at_highway_entry=" & Chr(34), -1, vbBinaryCompare) + 27)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "guidance_at_highway_entry=", -1, vbBinaryCompare) + 26)
                 End If
@@ -177,7 +182,7 @@ Carga01:
                 If Posicion1 <> 0 Then
                     ' The key is 24 characters, so +25 skips the opening quote as well.
                     Linea = Mid(Linea, InStrRev(Linea, "minimum_hnr_distance_km=" & Chr(34), -1, vbBinaryCompare) + 25)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "minimum_hnr_distance_km=", -1, vbBinaryCompare) + 24)
                 End If
@@ -201,7 +206,7 @@ Carga1:
                 If Posicion1 <> 0 Then
                     ' The key is 15 characters, so +16 skips the opening quote as well.
                     Linea = Mid(Linea, InStrRev(Linea, "slow_car_speed=" & Chr(34), -1, vbBinaryCompare) + 16)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "slow_car_speed=", -1, vbBinaryCompare) + 15)
                 End If
@@ -224,7 +229,7 @@ Carga2:
                 Posicion1 = InStr(Linea, "fast_car_speed=" & Chr(34), vbBinaryCompare)
                 If Posicion1 <> 0 Then
                     Linea = Mid(Linea, InStrRev(Linea, "fast_car_speed=" & Chr(34), -1, vbBinaryCompare) + 16)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "fast_car_speed=", -1, vbBinaryCompare) + 15)
                 End If
@@ -248,7 +253,7 @@ Carga3:
                 If Posicion1 <> 0 Then
                     ' The key is 17 characters, so +18 skips the opening quote as well.
                     Linea = Mid(Linea, InStrRev(Linea, "motorcycle_speed=" & Chr(34), -1, vbBinaryCompare) + 18)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "motorcycle_speed=", -1, vbBinaryCompare) + 17)
                 End If
@@ -272,7 +277,7 @@ Carga31:
                 If Posicion1 <> 0 Then
                     ' The key is 14 characters, so +15 skips the opening quote as well.
                     Linea = Mid(Linea, InStrRev(Linea, "offroad_speed=" & Chr(34), -1, vbBinaryCompare) + 15)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
+                    If InStrRev(Linea, Chr(34), -1, vbBinaryCompare) <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34), -1, vbBinaryCompare) - 1)
                 Else
                     Linea = Mid(Linea, InStrRev(Linea, "offroad_speed=", -1, vbBinaryCompare) + 14)
                 End If

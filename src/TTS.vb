@@ -46,7 +46,7 @@ Public Class TTS
                         ' the opening quote; the next line drops the closing quote and anything
                         ' after it. Example: tts_buffer="65536" gives 65536.
                         Linea = Mid(Linea, InStrRev(Linea, "tts_buffer=""") + 12)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         ' Unquoted form: the value is the rest of the line after the 11 characters
                         ' of tts_buffer=, any trailing text included.
@@ -69,7 +69,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "announce_exit_directions=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "announce_exit_directions=""") + 26)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "announce_exit_directions=") + 25)
                     End If
@@ -109,7 +109,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "always_say_road_names=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "always_say_road_names=""") + 23)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "always_say_road_names=") + 22)
                     End If
@@ -133,7 +133,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "announce_street_name=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "announce_street_name=""") + 22)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "announce_street_name=") + 21)
                     End If
@@ -154,7 +154,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "skip_exit_numbers=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "skip_exit_numbers=""") + 19)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "skip_exit_numbers=") + 18)
                     End If
@@ -175,7 +175,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "supress_trivial_right=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "supress_trivial_right=""") + 23)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "supress_trivial_right=") + 22)
                     End If
@@ -196,7 +196,7 @@ Public Class TTS
                     Posicion1 = InStr(Linea, "supress_trivial_left=""")
                     If Posicion1 <> 0 Then
                         Linea = Mid(Linea, InStrRev(Linea, "supress_trivial_left=""") + 22)
-                        Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                     Else
                         Linea = Mid(Linea, InStrRev(Linea, "supress_trivial_left=") + 21)
                     End If
@@ -214,12 +214,17 @@ Public Class TTS
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "priority=")
                 If Posicion <> 0 Then
-                    ' Only the quoted form is expected here: 10 skips priority= and the opening
-                    ' quote, then the text from the last quote on is dropped. Example:
-                    ' priority="HIGH" gives HIGH. A name outside the six cases still ticks
-                    ' CheckBox9 but leaves the combo text as it was.
-                    Linea = Mid(Linea, InStrRev(Linea, "priority=") + 10)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    ' 10 skips priority= and the opening quote, then the text from the last quote
+                    ' on is dropped. Example: priority="HIGH" gives HIGH. An unquoted value is the
+                    ' rest of the line. A name outside the six cases still ticks CheckBox9 but
+                    ' leaves the combo text as it was.
+                    Posicion1 = InStr(Linea, "priority=""")
+                    If Posicion1 <> 0 Then
+                        Linea = Mid(Linea, InStrRev(Linea, "priority=") + 10)
+                        If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    Else
+                        Linea = Mid(Linea, InStrRev(Linea, "priority=") + 9)
+                    End If
                     CheckBox9.Checked = True
                     Select Case Linea
                         Case "CRITICAL"

@@ -70,10 +70,9 @@ Partial Public Class Vision
                     ' the line.
                     Linea = Mid((Linea), InStrRev((Linea), "maxdistance=""") + 13)
                     ' This cuts at the last quote on the line, so for maxdistance="500" ;note the
-                    ' result is 500 and the trailing comment drops off. If a quoted value has no
-                    ' closing quote, InStrRev returns 0 and Mid raises an ArgumentException for a
-                    ' length of -1.
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    ' result is 500 and the trailing comment drops off. A quoted value with no
+                    ' closing quote keeps the rest of the line.
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     ' The unquoted form keeps everything after the '='. So maxdistance=500 ;note
                     ' puts "500 ;note" into the box, and trailing spaces are kept as well.
@@ -103,7 +102,7 @@ siguientelinealectura1:
                     ' "minzoom2d=" is 10 characters and the quote makes 11. For minzoom2d="3" the
                     ' value starts at position 12.
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=""") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=") + 10)
                 End If
@@ -124,7 +123,7 @@ siguientelinealectura12:
                 Posicion1 = InStr(Linea, "maxzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=""") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=") + 10)
                 End If
@@ -148,7 +147,7 @@ siguientelineaamarilla1:
                 If Posicion1 <> 0 Then
                     ' "defaultzoom2d=" is 14 characters, plus 1 for the quote.
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=""") + 15)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=") + 14)
                 End If
@@ -169,7 +168,7 @@ siguientelineaF2:
                 Posicion1 = InStr(Linea, "minzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom=") + 8)
                 End If
@@ -190,7 +189,7 @@ siguientelineaF3:
                 Posicion1 = InStr(Linea, "maxzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom=") + 8)
                 End If
@@ -211,7 +210,7 @@ siguientelineaF4:
                 Posicion1 = InStr(Linea, "minangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "minangle=""") + 10)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minangle=") + 9)
                 End If
@@ -232,7 +231,7 @@ siguientelineaF5:
                 Posicion1 = InStr(Linea, "maxangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxangle=""") + 10)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxangle=") + 9)
                 End If
@@ -253,7 +252,7 @@ siguientelineaF6:
                 Posicion1 = InStr(Linea, "defaultzoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=""") + 15)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=") + 14)
                 End If
@@ -274,7 +273,7 @@ siguientelineaF7:
                 Posicion1 = InStr(Linea, "defaultangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "defaultangle=""") + 14)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultangle=") + 13)
                 End If
@@ -295,7 +294,7 @@ siguientelineaF8:
                 Posicion1 = InStr(Linea, "angleoffset=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "angleoffset=""") + 13)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "angleoffset=") + 12)
                 End If
@@ -316,7 +315,7 @@ siguientelineaF9:
                 Posicion1 = InStr(Linea, "speedzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "speedzoom=""") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "speedzoom=") + 10)
                 End If
@@ -341,7 +340,7 @@ siguientelineaF10:
                 Posicion1 = InStr(Linea, "speedangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "speedangle=""") + 12)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "speedangle=") + 11)
                 End If
@@ -365,7 +364,7 @@ siguientelineaF11:
                 If Posicion1 <> 0 Then
                     ' "overview_enabled=" is 17 characters, plus 1 for the quote.
                     Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=""") + 18)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=") + 17)
                 End If
@@ -387,7 +386,7 @@ siguientelineaF12:
                 If Posicion1 <> 0 Then
                     ' "overview_distance=" is 18 characters, plus 1 for the quote.
                     Linea = Mid((Linea), InStrRev((Linea), "overview_distance=""") + 19)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_distance=") + 18)
                 End If
@@ -408,7 +407,7 @@ siguientelineaF13:
                 Posicion1 = InStr(Linea, "overview_zoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=""") + 17)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=") + 16)
                 End If
@@ -429,7 +428,7 @@ siguientelineaF14:
                 Posicion1 = InStr(Linea, "overview_angle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_angle=""") + 16)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_angle=") + 15)
                 End If
@@ -493,7 +492,7 @@ label1:
                 Posicion1 = InStr(Linea, "maxdistance=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxdistance=""") + 13)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxdistance=") + 12)
                 End If
@@ -526,7 +525,7 @@ label1s:
                 Posicion1 = InStr(Linea, "minzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=""") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=") + 10)
                 End If
@@ -560,7 +559,7 @@ label1s1:
                     ' "maxzoom2d=" & """" is the same 11-character pattern as the quoted literal
                     ' used in the temp-file branch.
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=" & """") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=") + 10)
                 End If
@@ -592,7 +591,7 @@ label1s2:
                 Posicion1 = InStr(Linea, "defaultzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=""") + 15)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=") + 14)
                 End If
@@ -625,7 +624,7 @@ label1s3:
                 Posicion1 = InStr(Linea, "minzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minzoom=") + 8)
                 End If
@@ -657,7 +656,7 @@ label1s4:
                 Posicion1 = InStr(Linea, "maxzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxzoom=") + 8)
                 End If
@@ -689,7 +688,7 @@ label1s5:
                 Posicion1 = InStr(Linea, "minangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "minangle=""") + 10)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "minangle=") + 9)
                 End If
@@ -721,7 +720,7 @@ label1s6:
                 Posicion1 = InStr(Linea, "maxangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "maxangle=""") + 10)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "maxangle=") + 9)
                 End If
@@ -753,7 +752,7 @@ label1s7:
                 Posicion1 = InStr(Linea, "defaultzoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=""") + 15)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=") + 14)
                 End If
@@ -786,7 +785,7 @@ label1s8:
                 Posicion1 = InStr(Linea, "defaultangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "defaultangle=""") + 14)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "defaultangle=") + 13)
                 End If
@@ -818,7 +817,7 @@ label1s9:
                 Posicion1 = InStr(Linea, "angleoffset=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "angleoffset=""") + 13)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "angleoffset=") + 12)
                 End If
@@ -851,7 +850,7 @@ label1s10:
                 Posicion1 = InStr(Linea, "speedzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "speedzoom=""") + 11)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "speedzoom=") + 10)
                 End If
@@ -883,7 +882,7 @@ label1s11:
                 Posicion1 = InStr(Linea, "speedangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "speedangle=""") + 12)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "speedangle=") + 11)
                 End If
@@ -916,7 +915,7 @@ label1s12:
                 Posicion1 = InStr(Linea, "overview_enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=""") + 18)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=") + 17)
                 End If
@@ -948,7 +947,7 @@ label1s13:
                 Posicion1 = InStr(Linea, "overview_distance=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_distance=""") + 19)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_distance=") + 18)
                 End If
@@ -980,7 +979,7 @@ label1s14:
                 Posicion1 = InStr(Linea, "overview_zoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=""") + 17)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=") + 16)
                 End If
@@ -1012,7 +1011,7 @@ label1s15:
                 Posicion1 = InStr(Linea, "overview_angle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "overview_angle=""") + 16)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "overview_angle=") + 15)
                 End If
@@ -1054,7 +1053,7 @@ label1s16:
                 Posicion1 = InStr(Linea, "enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "enabled=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "enabled=") + 8)
                 End If
@@ -1103,7 +1102,7 @@ label3:
                 Posicion1 = InStr(Linea, "enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     Linea = Mid((Linea), InStrRev((Linea), "enabled=""") + 9)
-                    Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                    If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
                     Linea = Mid((Linea), InStrRev((Linea), "enabled=") + 8)
                 End If

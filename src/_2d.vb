@@ -161,7 +161,7 @@ Public Class _2d
                             ' For show_planned_route_arrows="1", Mid starts just after the quote,
                             ' giving 1", and the next line cuts before the last quote, giving 1.
                             Linea = Mid(Linea, InStrRev(Linea, "show_planned_route_arrows=""") + 27)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "show_planned_route_arrows=") + 26)
                         End If
@@ -196,7 +196,7 @@ Public Class _2d
                             ' 17 is the length of max_icons_shown=" including the quote, and 16
                             ' without it.
                             Linea = Mid(Linea, InStrRev(Linea, "max_icons_shown=""") + 17)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "max_icons_shown=") + 16)
                         End If
@@ -228,7 +228,7 @@ Public Class _2d
                             ' 12 is the length of maxcarsize=" including the quote, and 11 without
                             ' it. The same offsets apply to mincarsize.
                             Linea = Mid(Linea, InStrRev(Linea, "maxcarsize=""") + 12)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
 
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "maxcarsize=") + 11)
@@ -261,7 +261,7 @@ Public Class _2d
                         Posicion1 = InStr(Linea, "mincarsize=""")
                         If Posicion1 <> 0 Then
                             Linea = Mid(Linea, InStrRev(Linea, "mincarsize=""") + 12)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "mincarsize=") + 11)
                         End If
@@ -293,7 +293,7 @@ Public Class _2d
                             ' 13 is the length of carcenter_y=" including the quote, and 12
                             ' without it.
                             Linea = Mid(Linea, InStrRev(Linea, "carcenter_y=""") + 13)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "carcenter_y=") + 12)
                         End If
@@ -324,7 +324,7 @@ Public Class _2d
                             ' 23 is the length of building_maxzoomlevel=" including the quote, and
                             ' 22 without it.
                             Linea = Mid(Linea, InStrRev(Linea, "building_maxzoomlevel=""") + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "building_maxzoomlevel=") + 22)
                         End If
@@ -355,7 +355,7 @@ Public Class _2d
                             ' The search text here omits the quote, but the offset of 23 is its
                             ' length of 22 plus one, so Mid still starts after the quote.
                             Linea = Mid(Linea, InStrRev(Linea, "label_rendering_order=") + 23)
-                            Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
+                            If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                         Else
                             Linea = Mid(Linea, InStrRev(Linea, "label_rendering_order=") + 22)
                         End If

@@ -27,12 +27,14 @@ Module RadaresTests
         Same(Lines("[speedcam]", "Speedcam_max_angle='20'", "Speedcam_snap_distance='300'"), ReadTmp("speedcam.tmp"))
         Same(Lines("[speedcam_category:0]", "activated_spoken_type=speech", "activated_speech='Radar'", "approach_beep_sound='!ding'", "overspeed_spoken_type=speech"), ReadTmp("speedcam_category..0.tmp"))
         Same(Lines("[speedcam_category:1]", "activated_spoken_type=none", "approach_beep_spoken_type=speech", "activated_min_speech_repeat_delay=-1"), ReadTmp("speedcam_category..1.tmp"))
+        WriteTmp("speedcam_category..1.tmp", ReadTmp("speedcam_category..1.tmp") & "approach_beep_sound=!wheel" & Environment.NewLine)
         f = Open("Radares")
         Same("20", Ctl(f, "ComboBox1").Text)
         Same(True, Ticked(f, "CheckBox13"))
         Choose(f, "ComboBox0", 1)
         Same(True, Ticked(f, "CheckBox7"))
         Same(True, Ticked(f, "CheckBox6n"))
+        Same("!wheel", Ctl(f, "ComboBox10").Text, "unquoted beep in a category file")
     End Sub
 
     ' A category left with nothing to write loses its file; an unticked key that sys.tmp holds
@@ -94,6 +96,13 @@ Module RadaresTests
         Same(Lines("[warning]", "warn_distances='1'", "speedcam_warning='1'", "is_spoken='1'", "speedwarn_alt_tolerance='100'", "speedwarn_tolerance='100'"), ReadTmp("warning.tmp"))
         Same(False, TmpExists("warning2.tmp"))
         Same(1, Messages)
+        ' A box changed after the preset, then a change of camera, saves the camera shown.
+        f = Open("Radares")
+        Tick(f, "CheckBox11", True)
+        Tick(f, "CheckBox6", False)
+        Choose(f, "ComboBox0", 1)
+        Has(ReadTmp("speedcam_category..11.tmp"), "activated_speech='Atención. Radar camuflado de velocidad variable'".Replace("'", Q))
+        HasNot(ReadTmp("speedcam_category..0.tmp"), "activated_spoken_type=speech")
     End Sub
 
     ' interc.tmp with a 0 on its first line switches off the snap distance and lookahead; a

@@ -62,6 +62,11 @@ Module SettingsTests
         f = Open("Ruta")
         Same("truck", Ctl(f, "ComboBox2").Text)
         Same(True, Ticked(f, "CheckBox4n"))
+        f.Close()
+        WriteTmp("route.tmp", Lines("[route]", "route_type=FAST", "vehicle_type='bus'"))
+        f = Open("Ruta")
+        Same("RÁPIDO", Ctl(f, "ComboBox1").Text, "unquoted route_type")
+        Same("bus", Ctl(f, "ComboBox2").Text)
     End Sub
 
     Public Sub RutasRoundTrip()

@@ -61,5 +61,9 @@ Module SoundTests
         Same(True, Ticked(f, "CheckBox2n"))
         Same(False, Ticked(f, "CheckBox2"))
         Same("Baja", Ctl(f, "ComboBox9").Text)
+        f.Close()
+        WriteTmp("tts.tmp", Lines("[tts]", "priority=CRITICAL"))
+        f = Open("TTS")
+        Same("Crítica", Ctl(f, "ComboBox9").Text, "unquoted priority")
     End Sub
 End Module

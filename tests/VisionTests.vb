@@ -30,6 +30,11 @@ Module VisionTests
         Choose(f, "ComboBox0", 2)
         Same("700", Ctl(f, "ComboBox1").Text)
         Same(True, Ticked(f, "CheckBox14"))
+        f.Close()
+        WriteTmp("camera1.tmp", Lines("[camera1]", "maxdistance='800", "minzoom2d='30'"))
+        f = Open("Vision")
+        Same("800", Ctl(f, "ComboBox1").Text, "no closing quote")
+        Same("30", Ctl(f, "ComboBox2").Text)
     End Sub
 
     ' With nothing ticked the camera file and both section files are removed on accept.
