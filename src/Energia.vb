@@ -34,7 +34,7 @@ Public Class Energia
             ' The prefix up to the last semicolon equals ";" only when the line's single semicolon
             ' is its first character. Such lines are treated as commented out and skipped. Lines
             ' with no semicolon give an empty prefix and are parsed.
-            a = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            a = Mid(Linea, 1, InStrRev(Linea, ";"))
             If a = ";" Then
             Else
                 Posicion = InStr(Linea, "backlight_day=") 'Devuelve la posición donde empieza
@@ -61,7 +61,7 @@ Public Class Energia
         Linea = StreamRU1.ReadLine
         Do While Linea IsNot Nothing
             Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            a = Mid(Linea, 1, InStrRev(Linea, ";"))
             If a = ";" Then
             Else
                 Posicion = InStr(Linea, "backlight_night=") 'Devuelve la posición donde empieza
@@ -83,7 +83,7 @@ Public Class Energia
         Linea = StreamRU2.ReadLine
         Do While Linea IsNot Nothing
             Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            a = Mid(Linea, 1, InStrRev(Linea, ";"))
             If a = ";" Then
             Else
                 Posicion = InStr(Linea, "powermgm_state=") 'Devuelve la posición donde empieza
@@ -107,7 +107,7 @@ Public Class Energia
         Linea = StreamRU3.ReadLine
         Do While Linea IsNot Nothing
             Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            a = Mid(Linea, 1, InStrRev(Linea, ";"))
             If a = ";" Then
             Else
                 Posicion = InStr(Linea, "skip_suspend_process_all=") 'Devuelve la posición donde empieza

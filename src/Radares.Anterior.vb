@@ -66,7 +66,7 @@ Public Class Radares
             ' This keeps everything up to and including the last ';'. It equals ";" only when the
             ' line's sole ';' is its first character, so ";a;b" is not skipped as a comment. A
             ' line with no ';' gives an empty result.
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = filex1.ReadLine()
@@ -126,7 +126,7 @@ Public Class Radares
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = filex2.ReadLine()
@@ -175,7 +175,7 @@ Public Class Radares
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = filex5.ReadLine()
@@ -224,7 +224,7 @@ Public Class Radares
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = filex6.ReadLine()
@@ -456,7 +456,7 @@ seguir:
         ' Activated spoken type
         Linea = archivotxt.ReadLine
         Do While Not Linea Is Nothing
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt.ReadLine()
@@ -496,7 +496,7 @@ seguir:
 
         Linea = archivotxt1.ReadLine
         Do While Not Linea Is Nothing
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt1.ReadLine()
@@ -535,7 +535,7 @@ seguir:
 
         Linea = archivotxt3.ReadLine
         Do While Not Linea Is Nothing
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt3.ReadLine()
@@ -574,7 +574,7 @@ seguir:
 
         Linea = archivotxt4.ReadLine
         Do While Not Linea Is Nothing
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt4.ReadLine()
@@ -610,7 +610,7 @@ seguir:
 
         Linea = archivotxt5.ReadLine
         Do While Not Linea Is Nothing
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt5.ReadLine()
@@ -680,7 +680,7 @@ seguir1:
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt01.ReadLine()
@@ -734,7 +734,7 @@ seguir1:
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt11.ReadLine()
@@ -788,7 +788,7 @@ seguir1:
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt31.ReadLine()
@@ -841,7 +841,7 @@ seguir1:
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt41.ReadLine()
@@ -890,7 +890,7 @@ seguir1:
                 Exit Do
             End If
 
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";"))
 
             If puntoycoma = ";" Then
                 Linea = archivotxt51.ReadLine()

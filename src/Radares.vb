@@ -150,7 +150,7 @@ Public Class Radares
             If Posicion2 <> 0 Then
                 Exit Do
             End If
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
             If puntoycoma = ";" Then
             Else
                 ' The key may stand anywhere on the line; the cuts below use InStrRev, so the last
@@ -200,7 +200,7 @@ Public Class Radares
             If Posicion2 <> 0 Then
                 Exit Do
             End If
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
             If puntoycoma = ";" Then
             Else
                 Posicion = InStr(Linea, "Speedcam_snap_distance=", CompareMethod.Text)
@@ -238,7 +238,7 @@ Public Class Radares
             If Posicion2 <> 0 Then
                 Exit Do
             End If
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
             If puntoycoma = ";" Then
             Else
                 Posicion = InStr(Linea, "Speedcam_max_lookahead=", CompareMethod.Text)
@@ -275,7 +275,7 @@ Public Class Radares
             If Posicion2 <> 0 Then
                 Exit Do
             End If
-            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+            puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
             If puntoycoma = ";" Then
             Else
                 Posicion = InStr(Linea, "Speedcam_maxdistance_from_road=", CompareMethod.Text)
@@ -656,7 +656,7 @@ salir:
             Linea = objreader1.ReadLine()
             Do Until Linea Is Nothing
 
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_spoken_type=", CompareMethod.Text)
@@ -688,7 +688,7 @@ salir:
             Linea = objreader4.ReadLine()
             Do Until Linea Is Nothing
 
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "approach_beep_spoken_type=", CompareMethod.Text)
@@ -715,7 +715,7 @@ salir:
             Linea = objreader7.ReadLine()
             Do Until Linea Is Nothing
 
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_min_speech_repeat_delay=", CompareMethod.Text)
@@ -748,7 +748,7 @@ salir:
             Linea = objreader8.ReadLine()
             Do Until Linea Is Nothing
 
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_speech=", CompareMethod.Text)
@@ -773,7 +773,7 @@ salir:
             objreader8.Close()
             Linea = objreader2.ReadLine()
             Do Until Linea Is Nothing
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
 
@@ -810,7 +810,7 @@ salir:
             Linea = objreader3.ReadLine()
             Do Until Linea Is Nothing
 
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "overspeed_spoken_type=", CompareMethod.Text)
@@ -872,7 +872,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_spoken_type=", CompareMethod.Text)
@@ -910,7 +910,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "approach_beep_spoken_type=", CompareMethod.Text)
@@ -948,7 +948,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_min_speech_repeat_delay=", CompareMethod.Text)
@@ -991,7 +991,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "activated_speech=", CompareMethod.Text)
@@ -1028,7 +1028,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
 
@@ -1072,7 +1072,7 @@ salir:
                 If Posicion2 <> 0 Then
                     Exit Do
                 End If
-                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text) + 0)
+                puntoycoma = Mid(Linea, 1, InStrRev(Linea, ";", -1, CompareMethod.Text))
                 If puntoycoma = ";" Then
                 Else
                     Posicion = InStr(Linea, "overspeed_spoken_type=", CompareMethod.Text)

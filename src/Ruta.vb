@@ -58,7 +58,7 @@ Public Class Ruta
             ' This keeps everything up to and including the last semicolon, or nothing when there
             ' is none. It equals ";" only when the line's one semicolon is its first character, so
             ' ";route_type=..." is skipped but "a;b" is still scanned.
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga
             Posicion = InStr(Linea, "route_type=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -91,7 +91,7 @@ Carga:
         ' VEHICULO ...
         Linea = ReadFile0.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga0
             Posicion = InStr(Linea, "vehicle_type=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -119,7 +119,7 @@ Carga0:
         ' RETRASOS ...
         Linea = ReadFile00.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga00
             Posicion = InStr(Linea, "correctness=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -144,7 +144,7 @@ Carga00:
         ' GUÍA EN RECORRIDO POR AUTOPISTAS ...
         Linea = ReadFile01.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga01
             Posicion = InStr(Linea, "guidance_at_highway_entry=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -174,7 +174,7 @@ Carga01:
         ' DESVIO MÁXIMO ...
         Linea = ReadFile1.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga1
             Posicion = InStr(Linea, "minimum_hnr_distance_km=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -198,7 +198,7 @@ Carga1:
         ' VEHICULO LENTO ...
         Linea = ReadFile2.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga2
             Posicion = InStr(Linea, "slow_car_speed=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -222,7 +222,7 @@ Carga2:
         ' VEHICULO RÁPIDO ...
         Linea = ReadFile3.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga3
             Posicion = InStr(Linea, "fast_car_speed=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -245,7 +245,7 @@ Carga3:
         ' VELOCIDAD PARA MOTOCICLETAS ...
         Linea = ReadFile31.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga31
             Posicion = InStr(Linea, "motorcycle_speed=", vbBinaryCompare)
             If Posicion <> 0 Then
@@ -269,7 +269,7 @@ Carga31:
         ' VELOCIDAD SIN ASFALTAR ...
         Linea = ReadFile32.ReadLine
         Do Until Linea Is Nothing
-            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare) + 0)
+            Comentario = Mid(Linea, 1, InStrRev(Linea, ";", -1, vbBinaryCompare))
             If Comentario = ";" Then GoTo Carga32
             Posicion = InStr(Linea, "offroad_speed=", vbBinaryCompare)
             If Posicion <> 0 Then

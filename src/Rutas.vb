@@ -88,7 +88,7 @@ Public Class Rutas
             ' Takes the text up to and including the last ";". It equals ";" only when the line
             ' starts with ";" and has no other ";". For ";app=\"x\"" this gives ";", so the line
             ' is skipped. A line with no ";" gives "", so it is processed.
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here1
             ' Plain substring search, so any key name that ends in these letters matches as well.
             Posicion = InStr(Linea, "app=")
@@ -112,7 +112,7 @@ here1:
 
         Linea = content.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here2
             Posicion = InStr(Linea, "content=")
             If Posicion Then
@@ -129,7 +129,7 @@ here2:
 
         Linea = data.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here3
             Posicion = InStr(Linea, "data=")
             If Posicion Then
@@ -144,7 +144,7 @@ here3:
 
         Linea = sdcardpath.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here4
             Posicion = InStr(Linea, "sdcardpath=")
             If Posicion Then
@@ -159,7 +159,7 @@ here4:
 
         Linea = kmlpoi.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here5
             Posicion = InStr(Linea, "kmlpoi=")
             If Posicion Then
@@ -176,7 +176,7 @@ here5:
 
         Linea = kmlroute.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here6
             Posicion = InStr(Linea, "kmlroute=")
             If Posicion Then
@@ -191,7 +191,7 @@ here6:
 
         Linea = user_car.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here7
             Posicion = InStr(Linea, "user_car=")
             If Posicion Then
@@ -208,7 +208,7 @@ here7:
 
         Linea = tts_loq.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here8
             Posicion = InStr(Linea, "tts_loq=")
             If Posicion Then
@@ -225,7 +225,7 @@ here8:
         ' matching line is found.
         Linea = secundario.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here9
             ' "as_secondary_root=0" also matches inside "has_secondary_root=0", the key that
             ' Button1_Click writes.
@@ -242,7 +242,7 @@ here9:
 
         Linea = tts_nua.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here10
             Posicion = InStr(Linea, "tts_nua_v5=")
             If Posicion Then
@@ -257,7 +257,7 @@ here10:
 
         Linea = radares.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here11
             Posicion = InStr(Linea, "speedcam=")
             If Posicion Then
@@ -272,7 +272,7 @@ here11:
 
         Linea = maps.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here12
             Posicion = InStr(Linea, "maps=")
             If Posicion Then
@@ -287,7 +287,7 @@ here12:
 
         Linea = buildings.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here13
             Posicion = InStr(Linea, "buildings=")
             If Posicion Then
@@ -311,7 +311,7 @@ here13:
 
         Linea = lang.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here14
             Posicion = InStr(Linea, "lang=")
             If Posicion Then
@@ -328,7 +328,7 @@ here14:
         ' edit.
         Linea = skin.ReadLine
         While Not Linea Is Nothing
-            compara = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            compara = Mid(Linea, 1, InStrRev(Linea, ";"))
             If compara = ";" Then GoTo here15
             Posicion = InStr(Linea, "skin=")
             If Posicion Then

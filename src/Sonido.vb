@@ -121,7 +121,7 @@ Public Class Sonido
       ' Parte is the text up to and including the last semicolon, or empty when the line has none.
       ' For ;sound_muted=1, InStrRev returns 1 and Parte is ";". For sound_muted=1, InStrRev
       ' returns 0 and Mid with length 0 gives an empty string.
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       ' Only a line whose single semicolon is its first character matches the ";" case. A
       ' semicolon later in the line, or spaces before it, gives a different Parte, and the line is
       ' parsed like any other.
@@ -169,7 +169,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -198,7 +198,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -230,7 +230,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -258,7 +258,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -286,7 +286,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -314,7 +314,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -342,7 +342,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -371,7 +371,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -400,7 +400,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -427,7 +427,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -454,7 +454,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -481,7 +481,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -508,7 +508,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -535,7 +535,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -562,7 +562,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -589,7 +589,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -617,7 +617,7 @@ Public Class Sonido
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -665,7 +665,7 @@ Quitar:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -692,7 +692,7 @@ Quitar:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -734,7 +734,7 @@ Quitar2:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -783,7 +783,7 @@ Quitar3:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -808,7 +808,7 @@ Quitar3:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -828,7 +828,7 @@ Quitar3:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -846,7 +846,7 @@ Quitar3:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else
@@ -866,7 +866,7 @@ Quitar3:
     Do Until Linea Is Nothing
       Dim Parte As String
       Parte = ""
-      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare) + 0)
+      Parte = Mid(Linea, 1, InStrRev(Linea, ";", , vbTextCompare))
       Select Case Parte
         Case ";"
         Case Else

@@ -36,7 +36,7 @@ Public Class TTS
             ' Keeps the text up to and including the last ';', so a line is skipped only when its
             ' only ';' is the first character. Example: ";tts_buffer=1" gives ";" and is skipped;
             ' "a;b" gives "a;" and is still parsed.
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "tts_buffer=")
                 If Posicion <> 0 Then
@@ -62,7 +62,7 @@ Public Class TTS
 
         Linea = reader2.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "announce_exit_directions=")
                 If Posicion <> 0 Then
@@ -83,7 +83,7 @@ Public Class TTS
 
         Linea = reader3.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 ' Either form of the line ticks CheckBox3. There is no No box for it, so an
                 ' unchecked box just leaves the key out on save.
@@ -102,7 +102,7 @@ Public Class TTS
 
         Linea = reader4.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "always_say_road_names=")
                 If Posicion <> 0 Then
@@ -126,7 +126,7 @@ Public Class TTS
 
         Linea = reader5.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "announce_street_name=")
                 If Posicion <> 0 Then
@@ -147,7 +147,7 @@ Public Class TTS
 
         Linea = reader6.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "skip_exit_numbers=")
                 If Posicion <> 0 Then
@@ -168,7 +168,7 @@ Public Class TTS
 
         Linea = reader7.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "supress_trivial_right=")
                 If Posicion <> 0 Then
@@ -189,7 +189,7 @@ Public Class TTS
 
         Linea = reader8.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "supress_trivial_left=")
                 If Posicion <> 0 Then
@@ -210,7 +210,7 @@ Public Class TTS
 
         Linea = reader9.ReadLine
         While Not Linea Is Nothing
-            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            Dim LineaComentario As String = Mid(Linea, 1, InStrRev(Linea, ";"))
             If LineaComentario <> ";" Then
                 Posicion = InStr(Linea, "priority=")
                 If Posicion <> 0 Then

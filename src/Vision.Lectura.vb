@@ -56,7 +56,7 @@ Partial Public Class Vision
             ' skipped. For example, ";maxdistance=9" is skipped. But ";a;maxdistance=9", "
             ' ;maxdistance=9" and "maxdistance=9 ;note" are all parsed. A line with no ';' gives
             ' an empty prefix and is parsed too.
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinealectura1
             '********************************************************************AJUSTES
             ' maxdistance=
@@ -92,7 +92,7 @@ siguientelinealectura1:
         rameras1.Close()
         Linea = rameras4.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinealectura12
             ' minzoom2d=
             Posicion = InStr(Linea, "minzoom2d=", CompareMethod.Binary)
@@ -115,7 +115,7 @@ siguientelinealectura12:
         rameras4.Close()
         Linea = rameras1n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaamarilla1
             ' maxzoom2d=
             Posicion = InStr(Linea, "maxzoom2d=", CompareMethod.Binary)
@@ -138,7 +138,7 @@ siguientelineaamarilla1:
 
         Linea = rameras7n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF2
             'defaultzoom2d=
             Posicion = InStr(Linea, "defaultzoom2d=", CompareMethod.Binary)
@@ -160,7 +160,7 @@ siguientelineaF2:
         rameras7n.Close()
         Linea = rameras2.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF3
             'minzoom=;  maxzoom=  minangle=  maxangle= defaultzoom3d=
             Posicion = InStr(Linea, "minzoom=", CompareMethod.Binary)
@@ -181,7 +181,7 @@ siguientelineaF3:
         rameras2.Close()
         Linea = rameras8.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF4
             'maxzoom=;
             Posicion = InStr(Linea, "maxzoom=", CompareMethod.Binary)
@@ -202,7 +202,7 @@ siguientelineaF4:
         rameras8.Close()
         Linea = rameras8n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF5
             'minangle=      
             Posicion = InStr(Linea, "minangle=", CompareMethod.Binary)
@@ -223,7 +223,7 @@ siguientelineaF5:
         rameras8n.Close()
         Linea = rameras11.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF6
             'maxangle=  
             Posicion = InStr(Linea, "maxangle=", CompareMethod.Binary)
@@ -244,7 +244,7 @@ siguientelineaF6:
         rameras11.Close()
         Linea = rameras12.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF7
             'defaultzoom3d= 
             Posicion = InStr(Linea, "defaultzoom3d=", CompareMethod.Binary)
@@ -265,7 +265,7 @@ siguientelineaF7:
         rameras12.Close()
         Linea = rameras3n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF8
             ' defaultangle=  
             Posicion = InStr(Linea, "defaultangle=", CompareMethod.Binary)
@@ -286,7 +286,7 @@ siguientelineaF8:
         rameras3n.Close()
         Linea = rameras4n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF9
             ' angleoffset=    
             Posicion = InStr(Linea, "angleoffset=", CompareMethod.Binary)
@@ -307,7 +307,7 @@ siguientelineaF9:
         rameras4n.Close()
         Linea = rameras13n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF10
             ' speedzoom=     
             Posicion = InStr(Linea, "speedzoom=", CompareMethod.Binary)
@@ -332,7 +332,7 @@ siguientelineaF10:
         rameras13n.Close()
         Linea = rameras6.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF11
             ' speedangle=      
             Posicion = InStr(Linea, "speedangle=", CompareMethod.Binary)
@@ -355,7 +355,7 @@ siguientelineaF11:
         '***********************************************************************************************************
         Linea = rameras13.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF12
             'overview_enabled=   
             Posicion = InStr(Linea, "overview_enabled=", CompareMethod.Binary)
@@ -377,7 +377,7 @@ siguientelineaF12:
         rameras13.Close()
         Linea = rameras9.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF13
             'overview_distance=
             Posicion = InStr(Linea, "overview_distance=", CompareMethod.Binary)
@@ -399,7 +399,7 @@ siguientelineaF13:
         rameras9.Close()
         Linea = rameras7.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF14
             ' overview_zoom3d=   
             Posicion = InStr(Linea, "overview_zoom3d=", CompareMethod.Binary)
@@ -420,7 +420,7 @@ siguientelineaF14:
         rameras7.Close()
         Linea = rameras14.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelineaF15
             ' overview_angle=  
             Posicion = InStr(Linea, "overview_angle=", CompareMethod.Binary)
@@ -483,7 +483,7 @@ label1:
             ' same rule.
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea
             '********************************************************************AJUSTES
             ' maxdistance=
@@ -517,7 +517,7 @@ label1s:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s
             ' minzoom2d=
             Posicion = InStr(Linea, "minzoom2d=", CompareMethod.Binary)
@@ -549,7 +549,7 @@ label1s1:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s1
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s1
             ' maxzoom2d=
             Posicion = InStr(Linea, "maxzoom2d=", CompareMethod.Binary)
@@ -583,7 +583,7 @@ label1s2:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s2
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s2
             'defaultzoom2d=
             Posicion = InStr(Linea, "defaultzoom2d=", CompareMethod.Binary)
@@ -616,7 +616,7 @@ label1s3:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s3
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s3
             ' "minzoom="
             Posicion = InStr(Linea, "minzoom=", CompareMethod.Binary)
@@ -648,7 +648,7 @@ label1s4:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s4
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s4
             'maxzoom=;
             Posicion = InStr(Linea, "maxzoom=", CompareMethod.Binary)
@@ -680,7 +680,7 @@ label1s5:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s5
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s5
             'minangle=      
             Posicion = InStr(Linea, "minangle=", CompareMethod.Binary)
@@ -712,7 +712,7 @@ label1s6:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s6
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s6
             'maxangle=  
             Posicion = InStr(Linea, "maxangle=", CompareMethod.Binary)
@@ -744,7 +744,7 @@ label1s7:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s7
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s7
             'defaultzoom3d= 
             Posicion = InStr(Linea, "defaultzoom3d=", CompareMethod.Binary)
@@ -777,7 +777,7 @@ label1s8:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s8
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s8
             ' defaultangle=  
             Posicion = InStr(Linea, "defaultangle=", CompareMethod.Binary)
@@ -809,7 +809,7 @@ label1s9:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s9
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s9
             ' angleoffset=    
             Posicion = InStr(Linea, "angleoffset=", CompareMethod.Binary)
@@ -842,7 +842,7 @@ label1s10:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s10
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s10
             ' speedzoom=     
             Posicion = InStr(Linea, "speedzoom=", CompareMethod.Binary)
@@ -874,7 +874,7 @@ label1s11:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s11
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s11
             ' speedangle=      
             Posicion = InStr(Linea, "speedangle=", CompareMethod.Binary)
@@ -907,7 +907,7 @@ label1s12:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s12
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s12
             ' overview_enabled=     
             Posicion = InStr(Linea, "overview_enabled=", CompareMethod.Binary)
@@ -939,7 +939,7 @@ label1s13:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s13
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s13
             'overview_distance=
             Posicion = InStr(Linea, "overview_distance=", CompareMethod.Binary)
@@ -971,7 +971,7 @@ label1s14:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s14
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s14
             ' overview_zoom3d=   
             Posicion = InStr(Linea, "overview_zoom3d=", CompareMethod.Binary)
@@ -1003,7 +1003,7 @@ label1s15:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s15
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s15
             ' overview_angle=  
             Posicion = InStr(Linea, "overview_angle=", CompareMethod.Binary)
@@ -1045,7 +1045,7 @@ label1s16:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label2s16
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1s16
             'enabled=
             Posicion = InStr(Linea, "enabled=", CompareMethod.Binary)
@@ -1094,7 +1094,7 @@ label3:
         Do While Not Linea Is Nothing
             d = InStr(Linea, "[", CompareMethod.Binary)
             If d <> 0 Then GoTo label4
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
             If sufijo = ";" Then GoTo siguientelinea1
             'enabled=
             Posicion = InStr(Linea, "enabled=", CompareMethod.Binary)

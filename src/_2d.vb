@@ -145,7 +145,7 @@ Public Class _2d
                 ' Primero is the text up to the last ";". It equals ";" only when the line's sole
                 ' semicolon is its first character, and only then is the line skipped as a
                 ' comment.
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura2.ReadLine()
 
@@ -183,7 +183,7 @@ Public Class _2d
             Linea = lectura3.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura3.ReadLine()
 
@@ -215,7 +215,7 @@ Public Class _2d
             Linea = lectura4.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura4.ReadLine()
 
@@ -250,7 +250,7 @@ Public Class _2d
             Linea = lectura5.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura5.ReadLine()
 
@@ -280,7 +280,7 @@ Public Class _2d
             Linea = lectura7.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura7.ReadLine()
 
@@ -312,7 +312,7 @@ Public Class _2d
             Linea = lectura8.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura8.ReadLine()
 
@@ -341,7 +341,7 @@ Public Class _2d
             Linea = lectura9.ReadLine()
             While Linea IsNot Nothing
 
-                Primero = Mid(Linea, 1, InStrRev(Linea, ";") + 0)
+                Primero = Mid(Linea, 1, InStrRev(Linea, ";"))
                 If Primero = ";" Then
                     Linea = lectura9.ReadLine()
 
