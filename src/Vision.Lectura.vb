@@ -68,7 +68,7 @@ Partial Public Class Vision
                     ' makes 13. For maxdistance="500" the key starts at 1, so Mid starts at 14 and
                     ' gives 500". InStrRev takes the key's last occurrence if it appears twice on
                     ' the line.
-                    Linea = Mid((Linea), InStrRev((Linea), "maxdistance=""") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxdistance=""") + 13)
                     ' This cuts at the last quote on the line, so for maxdistance="500" ;note the
                     ' result is 500 and the trailing comment drops off. A quoted value with no
                     ' closing quote keeps the rest of the line.
@@ -76,7 +76,7 @@ Partial Public Class Vision
                 Else
                     ' The unquoted form keeps everything after the '='. So maxdistance=500 ;note
                     ' puts "500 ;note" into the box, and trailing spaces are kept as well.
-                    Linea = Mid((Linea), InStrRev((Linea), "maxdistance=") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxdistance=") + 12)
                 End If
                 ' The loop goes on after a match, so a later line with the same key overwrites the
                 ' text and the last occurrence in the file wins. The box is ticked at the first
@@ -101,10 +101,10 @@ siguientelinealectura1:
                 If Posicion1 <> 0 Then
                     ' "minzoom2d=" is 10 characters and the quote makes 11. For minzoom2d="3" the
                     ' value starts at position 12.
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=""") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom2d=""") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom2d=") + 10)
                 End If
                 ComboBox2.Text = Linea
                 CheckBox2.Checked = True
@@ -122,10 +122,10 @@ siguientelinealectura12:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=""") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom2d=""") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom2d=") + 10)
                 End If
                 ComboBox3.Text = Linea
                 CheckBox3.Checked = True
@@ -146,10 +146,10 @@ siguientelineaamarilla1:
                 Posicion1 = InStr(Linea, "defaultzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     ' "defaultzoom2d=" is 14 characters, plus 1 for the quote.
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=""") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom2d=""") + 15)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom2d=") + 14)
                 End If
                 ComboBox4.Text = Linea
                 CheckBox4.Checked = True
@@ -167,10 +167,10 @@ siguientelineaF2:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "minzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom=") + 8)
                 End If
                 ComboBox5.Text = Linea
                 CheckBox5.Checked = True
@@ -188,10 +188,10 @@ siguientelineaF3:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom=") + 8)
                 End If
                 ComboBox6.Text = Linea
                 CheckBox6.Checked = True
@@ -209,10 +209,10 @@ siguientelineaF4:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "minangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "minangle=""") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "minangle=""") + 10)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minangle=") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "minangle=") + 9)
                 End If
                 ComboBox7.Text = Linea
                 CheckBox7.Checked = True
@@ -230,10 +230,10 @@ siguientelineaF5:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxangle=""") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxangle=""") + 10)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxangle=") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxangle=") + 9)
                 End If
                 ComboBox8.Text = Linea
                 CheckBox8.Checked = True
@@ -251,10 +251,10 @@ siguientelineaF6:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "defaultzoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=""") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom3d=""") + 15)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom3d=") + 14)
                 End If
                 ComboBox9.Text = Linea
                 CheckBox9.Checked = True
@@ -272,10 +272,10 @@ siguientelineaF7:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "defaultangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultangle=""") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultangle=""") + 14)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultangle=") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultangle=") + 13)
                 End If
                 ComboBox10.Text = Linea
                 CheckBox10.Checked = True
@@ -293,10 +293,10 @@ siguientelineaF8:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "angleoffset=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "angleoffset=""") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "angleoffset=""") + 13)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "angleoffset=") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "angleoffset=") + 12)
                 End If
                 ComboBox11.Text = Linea
                 CheckBox11.Checked = True
@@ -314,10 +314,10 @@ siguientelineaF9:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "speedzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "speedzoom=""") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedzoom=""") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "speedzoom=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedzoom=") + 10)
                 End If
                 ' Only the exact text "1" or "0" ticks a box. An unquoted value with a trailing
                 ' space or comment, such as "1 ", ticks neither. If the file holds both values for
@@ -339,10 +339,10 @@ siguientelineaF10:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "speedangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "speedangle=""") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedangle=""") + 12)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "speedangle=") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedangle=") + 11)
                 End If
                 If Linea = "1" Then CheckBox13.Checked = True
                 If Linea = "0" Then CheckBox13n.Checked = True
@@ -363,10 +363,10 @@ siguientelineaF11:
                 Posicion1 = InStr(Linea, "overview_enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     ' "overview_enabled=" is 17 characters, plus 1 for the quote.
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=""") + 18)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_enabled=""") + 18)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=") + 17)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_enabled=") + 17)
                 End If
                 If Linea = "1" Then CheckBox14.Checked = True
                 If Linea = "0" Then CheckBox14n.Checked = True
@@ -385,10 +385,10 @@ siguientelineaF12:
                 Posicion1 = InStr(Linea, "overview_distance=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
                     ' "overview_distance=" is 18 characters, plus 1 for the quote.
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_distance=""") + 19)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_distance=""") + 19)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_distance=") + 18)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_distance=") + 18)
                 End If
                 ComboBox15.Text = Linea
                 CheckBox15.Checked = True
@@ -406,10 +406,10 @@ siguientelineaF13:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_zoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=""") + 17)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_zoom3d=""") + 17)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=") + 16)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_zoom3d=") + 16)
                 End If
                 ComboBox16.Text = Linea
                 CheckBox16.Checked = True
@@ -427,10 +427,10 @@ siguientelineaF14:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_angle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_angle=""") + 16)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_angle=""") + 16)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_angle=") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_angle=") + 15)
                 End If
                 ComboBox17.Text = Linea
                 CheckBox17.Checked = True
@@ -491,10 +491,10 @@ label1:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxdistance=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxdistance=""") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxdistance=""") + 13)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxdistance=") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxdistance=") + 12)
                 End If
                 ComboBox1.Text = Linea
                 CheckBox1.Checked = True
@@ -524,10 +524,10 @@ label1s:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "minzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=""") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom2d=""") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom2d=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom2d=") + 10)
                 End If
                 ComboBox2.Text = Linea
                 CheckBox2.Checked = True
@@ -558,10 +558,10 @@ label1s1:
                 If Posicion1 <> 0 Then
                     ' "maxzoom2d=" & """" is the same 11-character pattern as the quoted literal
                     ' used in the temp-file branch.
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=" & """") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom2d=" & """") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom2d=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom2d=") + 10)
                 End If
                 ComboBox3.Text = Linea
                 CheckBox3.Checked = True
@@ -590,10 +590,10 @@ label1s2:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "defaultzoom2d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=""") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom2d=""") + 15)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom2d=") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom2d=") + 14)
                 End If
                 ComboBox4.Text = Linea
                 CheckBox4.Checked = True
@@ -623,10 +623,10 @@ label1s3:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "minzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minzoom=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "minzoom=") + 8)
                 End If
                 ComboBox5.Text = Linea
                 CheckBox5.Checked = True
@@ -655,10 +655,10 @@ label1s4:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxzoom=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxzoom=") + 8)
                 End If
                 ComboBox6.Text = Linea
                 CheckBox6.Checked = True
@@ -687,10 +687,10 @@ label1s5:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "minangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "minangle=""") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "minangle=""") + 10)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "minangle=") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "minangle=") + 9)
                 End If
                 ComboBox7.Text = Linea
                 CheckBox7.Checked = True
@@ -719,10 +719,10 @@ label1s6:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "maxangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "maxangle=""") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxangle=""") + 10)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "maxangle=") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "maxangle=") + 9)
                 End If
                 ComboBox8.Text = Linea
                 CheckBox8.Checked = True
@@ -751,10 +751,10 @@ label1s7:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "defaultzoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=""") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom3d=""") + 15)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultzoom3d=") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultzoom3d=") + 14)
                 End If
                 ComboBox9.Text = Linea
                 CheckBox9.Checked = True
@@ -784,10 +784,10 @@ label1s8:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "defaultangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultangle=""") + 14)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultangle=""") + 14)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "defaultangle=") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "defaultangle=") + 13)
                 End If
                 ComboBox10.Text = Linea
                 CheckBox10.Checked = True
@@ -816,10 +816,10 @@ label1s9:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "angleoffset=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "angleoffset=""") + 13)
+                    Linea = Mid(Linea, InStrRev(Linea, "angleoffset=""") + 13)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "angleoffset=") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "angleoffset=") + 12)
                 End If
                 ComboBox11.Text = Linea
                 CheckBox11.Checked = True
@@ -849,10 +849,10 @@ label1s10:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "speedzoom=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "speedzoom=""") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedzoom=""") + 11)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "speedzoom=") + 10)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedzoom=") + 10)
                 End If
                 If Linea = "1" Then CheckBox12.Checked = True
                 If Linea = "0" Then CheckBox12n.Checked = True
@@ -881,10 +881,10 @@ label1s11:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "speedangle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "speedangle=""") + 12)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedangle=""") + 12)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "speedangle=") + 11)
+                    Linea = Mid(Linea, InStrRev(Linea, "speedangle=") + 11)
                 End If
                 If Linea = "1" Then CheckBox13.Checked = True
                 If Linea = "0" Then CheckBox13n.Checked = True
@@ -914,10 +914,10 @@ label1s12:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=""") + 18)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_enabled=""") + 18)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_enabled=") + 17)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_enabled=") + 17)
                 End If
                 If Linea = "1" Then CheckBox14.Checked = True
                 If Linea = "0" Then CheckBox14n.Checked = True
@@ -946,10 +946,10 @@ label1s13:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_distance=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_distance=""") + 19)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_distance=""") + 19)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_distance=") + 18)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_distance=") + 18)
                 End If
                 ComboBox15.Text = Linea
                 CheckBox15.Checked = True
@@ -978,10 +978,10 @@ label1s14:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_zoom3d=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=""") + 17)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_zoom3d=""") + 17)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_zoom3d=") + 16)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_zoom3d=") + 16)
                 End If
                 ComboBox16.Text = Linea
                 CheckBox16.Checked = True
@@ -1010,10 +1010,10 @@ label1s15:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "overview_angle=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_angle=""") + 16)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_angle=""") + 16)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "overview_angle=") + 15)
+                    Linea = Mid(Linea, InStrRev(Linea, "overview_angle=") + 15)
                 End If
                 ComboBox17.Text = Linea
                 CheckBox17.Checked = True
@@ -1052,10 +1052,10 @@ label1s16:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "enabled=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "enabled=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "enabled=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "enabled=") + 8)
                 End If
                 If Linea = "1" Then CheckBox18.Checked = True
                 If Linea = "0" Then CheckBox18n.Checked = True
@@ -1101,10 +1101,10 @@ label3:
             If Posicion <> 0 Then
                 Posicion1 = InStr(Linea, "enabled=""", CompareMethod.Binary)
                 If Posicion1 <> 0 Then
-                    Linea = Mid((Linea), InStrRev((Linea), "enabled=""") + 9)
+                    Linea = Mid(Linea, InStrRev(Linea, "enabled=""") + 9)
                     If InStrRev(Linea, """") <> 0 Then Linea = Mid(Linea, 1, InStrRev(Linea, """") - 1)
                 Else
-                    Linea = Mid((Linea), InStrRev((Linea), "enabled=") + 8)
+                    Linea = Mid(Linea, InStrRev(Linea, "enabled=") + 8)
                 End If
                 If Linea = "1" Then CheckBox19.Checked = True
                 If Linea = "0" Then CheckBox19n.Checked = True
