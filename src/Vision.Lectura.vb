@@ -8,7 +8,7 @@ Partial Public Class Vision
     ''' file fallback. Each camera key gets its own reader and its own full pass over the file.
     ''' </summary>
     Private Sub Funcionlectura()
-        Dim d As Integer
+        Dim Posicion2 As Integer
         Dim ruta As String
         ' GetTempPath ends with a separator, so none is added before the folder name. With
         ' variable 2 the path ends in \sysconfigurator\camera2.tmp.
@@ -31,33 +31,33 @@ Partial Public Class Vision
             ' steps still run, since they first look in their own files.
             GoTo systxt
         End If
-        Dim sufijo As String
+        Dim prefijo As String
         'RESTO DE LECTURAS GRAFICA DE CONFIGURACIÓN.AJUSTES, AJUSTES2, AJUSTES3, Y ESPEC.
-        Dim rameras1 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras4 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras7n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras8n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras8 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras2 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras7 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras9 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras11 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras12 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras1n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras3n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras13n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras4n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras6 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras13 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras14 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Linea = rameras1.ReadLine
+        Dim camaras1 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras4 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras7n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras8n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras8 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras2 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras7 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras9 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras11 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras12 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras1n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras3n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras13n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras4n As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras6 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras13 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras14 As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Linea = camaras1.ReadLine
         Do While Not Linea Is Nothing
             ' Only a line whose last ';' is also its first character counts as a comment and is
             ' skipped. For example, ";maxdistance=9" is skipped. But ";a;maxdistance=9", "
             ' ;maxdistance=9" and "maxdistance=9 ;note" are all parsed. A line with no ';' gives
             ' an empty prefix and is parsed too.
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinealectura1
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinealectura1
             '********************************************************************AJUSTES
             ' maxdistance=
             Posicion = InStr(Linea, "maxdistance=", CompareMethod.Binary)
@@ -87,13 +87,13 @@ Partial Public Class Vision
 siguientelinealectura1:
             ' Linea now holds the extracted value and no longer the line. Reading the next line
             ' here is what moves the scan forward; the same holds for every loop below.
-            Linea = rameras1.ReadLine
+            Linea = camaras1.ReadLine
         Loop
-        rameras1.Close()
-        Linea = rameras4.ReadLine
+        camaras1.Close()
+        Linea = camaras4.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinealectura12
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinealectura12
             ' minzoom2d=
             Posicion = InStr(Linea, "minzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -110,13 +110,13 @@ siguientelinealectura1:
                 CheckBox2.Checked = True
             End If
 siguientelinealectura12:
-            Linea = rameras4.ReadLine
+            Linea = camaras4.ReadLine
         Loop
-        rameras4.Close()
-        Linea = rameras1n.ReadLine
+        camaras4.Close()
+        Linea = camaras1n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaamarilla1
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaamarilla1
             ' maxzoom2d=
             Posicion = InStr(Linea, "maxzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -131,15 +131,15 @@ siguientelinealectura12:
                 CheckBox3.Checked = True
             End If
 siguientelineaamarilla1:
-            Linea = rameras1n.ReadLine
+            Linea = camaras1n.ReadLine
         Loop
-        rameras1n.Close()
+        camaras1n.Close()
         '****************************************************************************Fin-AJUSTES
 
-        Linea = rameras7n.ReadLine
+        Linea = camaras7n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF2
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF2
             'defaultzoom2d=
             Posicion = InStr(Linea, "defaultzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -155,13 +155,13 @@ siguientelineaamarilla1:
                 CheckBox4.Checked = True
             End If
 siguientelineaF2:
-            Linea = rameras7n.ReadLine
+            Linea = camaras7n.ReadLine
         Loop
-        rameras7n.Close()
-        Linea = rameras2.ReadLine
+        camaras7n.Close()
+        Linea = camaras2.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF3
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF3
             'minzoom=;  maxzoom=  minangle=  maxangle= defaultzoom3d=
             Posicion = InStr(Linea, "minzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -176,13 +176,13 @@ siguientelineaF2:
                 CheckBox5.Checked = True
             End If
 siguientelineaF3:
-            Linea = rameras2.ReadLine
+            Linea = camaras2.ReadLine
         Loop
-        rameras2.Close()
-        Linea = rameras8.ReadLine
+        camaras2.Close()
+        Linea = camaras8.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF4
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF4
             'maxzoom=;
             Posicion = InStr(Linea, "maxzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -197,13 +197,13 @@ siguientelineaF3:
                 CheckBox6.Checked = True
             End If
 siguientelineaF4:
-            Linea = rameras8.ReadLine
+            Linea = camaras8.ReadLine
         Loop
-        rameras8.Close()
-        Linea = rameras8n.ReadLine
+        camaras8.Close()
+        Linea = camaras8n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF5
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF5
             'minangle=      
             Posicion = InStr(Linea, "minangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -218,13 +218,13 @@ siguientelineaF4:
                 CheckBox7.Checked = True
             End If
 siguientelineaF5:
-            Linea = rameras8n.ReadLine
+            Linea = camaras8n.ReadLine
         Loop
-        rameras8n.Close()
-        Linea = rameras11.ReadLine
+        camaras8n.Close()
+        Linea = camaras11.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF6
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF6
             'maxangle=  
             Posicion = InStr(Linea, "maxangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -239,13 +239,13 @@ siguientelineaF5:
                 CheckBox8.Checked = True
             End If
 siguientelineaF6:
-            Linea = rameras11.ReadLine
+            Linea = camaras11.ReadLine
         Loop
-        rameras11.Close()
-        Linea = rameras12.ReadLine
+        camaras11.Close()
+        Linea = camaras12.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF7
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF7
             'defaultzoom3d= 
             Posicion = InStr(Linea, "defaultzoom3d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -260,13 +260,13 @@ siguientelineaF6:
                 CheckBox9.Checked = True
             End If
 siguientelineaF7:
-            Linea = rameras12.ReadLine
+            Linea = camaras12.ReadLine
         Loop
-        rameras12.Close()
-        Linea = rameras3n.ReadLine
+        camaras12.Close()
+        Linea = camaras3n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF8
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF8
             ' defaultangle=  
             Posicion = InStr(Linea, "defaultangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -281,13 +281,13 @@ siguientelineaF7:
                 CheckBox10.Checked = True
             End If
 siguientelineaF8:
-            Linea = rameras3n.ReadLine
+            Linea = camaras3n.ReadLine
         Loop
-        rameras3n.Close()
-        Linea = rameras4n.ReadLine
+        camaras3n.Close()
+        Linea = camaras4n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF9
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF9
             ' angleoffset=    
             Posicion = InStr(Linea, "angleoffset=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -302,13 +302,13 @@ siguientelineaF8:
                 CheckBox11.Checked = True
             End If
 siguientelineaF9:
-            Linea = rameras4n.ReadLine
+            Linea = camaras4n.ReadLine
         Loop
-        rameras4n.Close()
-        Linea = rameras13n.ReadLine
+        camaras4n.Close()
+        Linea = camaras13n.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF10
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF10
             ' speedzoom=     
             Posicion = InStr(Linea, "speedzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -327,13 +327,13 @@ siguientelineaF9:
                 If Linea = "0" Then CheckBox12n.Checked = True
             End If
 siguientelineaF10:
-            Linea = rameras13n.ReadLine
+            Linea = camaras13n.ReadLine
         Loop
-        rameras13n.Close()
-        Linea = rameras6.ReadLine
+        camaras13n.Close()
+        Linea = camaras6.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF11
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF11
             ' speedangle=      
             Posicion = InStr(Linea, "speedangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -348,15 +348,15 @@ siguientelineaF10:
                 If Linea = "0" Then CheckBox13n.Checked = True
             End If
 siguientelineaF11:
-            Linea = rameras6.ReadLine
+            Linea = camaras6.ReadLine
         Loop
-        rameras6.Close()
+        camaras6.Close()
 
         '***********************************************************************************************************
-        Linea = rameras13.ReadLine
+        Linea = camaras13.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF12
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF12
             'overview_enabled=   
             Posicion = InStr(Linea, "overview_enabled=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -372,13 +372,13 @@ siguientelineaF11:
                 If Linea = "0" Then CheckBox14n.Checked = True
             End If
 siguientelineaF12:
-            Linea = rameras13.ReadLine
+            Linea = camaras13.ReadLine
         Loop
-        rameras13.Close()
-        Linea = rameras9.ReadLine
+        camaras13.Close()
+        Linea = camaras9.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF13
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF13
             'overview_distance=
             Posicion = InStr(Linea, "overview_distance=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -394,13 +394,13 @@ siguientelineaF12:
                 CheckBox15.Checked = True
             End If
 siguientelineaF13:
-            Linea = rameras9.ReadLine
+            Linea = camaras9.ReadLine
         Loop
-        rameras9.Close()
-        Linea = rameras7.ReadLine
+        camaras9.Close()
+        Linea = camaras7.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF14
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF14
             ' overview_zoom3d=   
             Posicion = InStr(Linea, "overview_zoom3d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -415,13 +415,13 @@ siguientelineaF13:
                 CheckBox16.Checked = True
             End If
 siguientelineaF14:
-            Linea = rameras7.ReadLine
+            Linea = camaras7.ReadLine
         Loop
-        rameras7.Close()
-        Linea = rameras14.ReadLine
+        camaras7.Close()
+        Linea = camaras14.ReadLine
         Do While Not Linea Is Nothing
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelineaF15
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelineaF15
             ' overview_angle=  
             Posicion = InStr(Linea, "overview_angle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -436,55 +436,55 @@ siguientelineaF14:
                 CheckBox17.Checked = True
             End If
 siguientelineaF15:
-            Linea = rameras14.ReadLine
+            Linea = camaras14.ReadLine
         Loop
-        rameras14.Close()
+        camaras14.Close()
         ' The camera keys came from the temp file, so the system-file camera section is skipped.
         GoTo systxt
 lectura:
         ' ruta is assigned here because the jump from the top bypasses the temp-file assignment.
         ruta = rusystxt
-        Dim rameras As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras As System.IO.StreamReader = New System.IO.StreamReader(ruta)
         'Lectura de system.txt solo cuando no hay camera.ini.tmp
-        Dim rameras2v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras1s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras4s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras7ns As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras8ns As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras8s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras2s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras11v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras12v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras13nv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras6v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras4v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras13v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras9v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras11vv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Dim rameras12vv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
-        Linea = rameras.ReadLine
+        Dim camaras2v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras1s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras4s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras7ns As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras8ns As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras8s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras2s As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras11v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras12v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras13nv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras6v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras4v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras13v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras9v As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras11vv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Dim camaras12vv As System.IO.StreamReader = New System.IO.StreamReader(ruta)
+        Linea = camaras.ReadLine
         Do While Not Linea Is Nothing
             ' This is a substring test, and it has no comment check, so a header line that starts
             ' with ';' still opens the section. The closing ']' keeps a search for [camera1] from
             ' also matching [camera10] when variable is 1.
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1
-            Linea = rameras.ReadLine
+            If Posicion <> 0 Then GoTo enseccion
+            Linea = camaras.ReadLine
         Loop
 ' If the header is never found, the reader is already at the end. The ReadLine below then returns
 ' Nothing and no key is read from the system file, so the controls keep their earlier values.
-label1:
+enseccion:
         ' Key reading starts on the line after the header, so the header itself is never parsed as
         ' a key.
-        Linea = rameras.ReadLine
+        Linea = camaras.ReadLine
         Do While Not Linea Is Nothing
             ' Any '[' anywhere on a line ends the section, even inside a value or on a ';' line,
             ' because this test runs before the comment test. The key loops below all follow the
             ' same rule.
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccion
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea
             '********************************************************************AJUSTES
             ' maxdistance=
             Posicion = InStr(Linea, "maxdistance=", CompareMethod.Binary)
@@ -501,24 +501,24 @@ label1:
             End If
 
 siguientelinea:
-            Linea = rameras.ReadLine
+            Linea = camaras.ReadLine
         Loop
-label2:
-        rameras.Close()
+finseccion:
+        camaras.Close()
 
-        Linea = rameras1s.ReadLine
+        Linea = camaras1s.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s
-            Linea = rameras1s.ReadLine
+            If Posicion <> 0 Then GoTo enseccions
+            Linea = camaras1s.ReadLine
         Loop
-label1s:
-        Linea = rameras1s.ReadLine
+enseccions:
+        Linea = camaras1s.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s
             ' minzoom2d=
             Posicion = InStr(Linea, "minzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -533,24 +533,24 @@ label1s:
                 CheckBox2.Checked = True
             End If
 siguientelinea1s:
-            Linea = rameras1s.ReadLine
+            Linea = camaras1s.ReadLine
         Loop
-label2s:
-        rameras1s.Close()
+finseccions:
+        camaras1s.Close()
 
-        Linea = rameras4s.ReadLine
+        Linea = camaras4s.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s1
-            Linea = rameras4s.ReadLine
+            If Posicion <> 0 Then GoTo enseccions1
+            Linea = camaras4s.ReadLine
         Loop
-label1s1:
-        Linea = rameras4s.ReadLine
+enseccions1:
+        Linea = camaras4s.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s1
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s1
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions1
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s1
             ' maxzoom2d=
             Posicion = InStr(Linea, "maxzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -567,24 +567,24 @@ label1s1:
                 CheckBox3.Checked = True
             End If
 siguientelinea1s1:
-            Linea = rameras4s.ReadLine
+            Linea = camaras4s.ReadLine
         Loop
-label2s1:
-        rameras4s.Close()
+finseccions1:
+        camaras4s.Close()
         'AJUSTES2
-        Linea = rameras7ns.ReadLine
+        Linea = camaras7ns.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s2
-            Linea = rameras7ns.ReadLine
+            If Posicion <> 0 Then GoTo enseccions2
+            Linea = camaras7ns.ReadLine
         Loop
-label1s2:
-        Linea = rameras7ns.ReadLine
+enseccions2:
+        Linea = camaras7ns.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s2
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s2
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions2
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s2
             'defaultzoom2d=
             Posicion = InStr(Linea, "defaultzoom2d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -599,25 +599,25 @@ label1s2:
                 CheckBox4.Checked = True
             End If
 siguientelinea1s2:
-            Linea = rameras7ns.ReadLine
+            Linea = camaras7ns.ReadLine
         Loop
-label2s2:
-        rameras7ns.Close()
+finseccions2:
+        camaras7ns.Close()
 
         'SIGUIENTES DE AJUSTES 3 y SPEED
-        Linea = rameras2s.ReadLine
+        Linea = camaras2s.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s3
-            Linea = rameras2s.ReadLine
+            If Posicion <> 0 Then GoTo enseccions3
+            Linea = camaras2s.ReadLine
         Loop
-label1s3:
-        Linea = rameras2s.ReadLine
+enseccions3:
+        Linea = camaras2s.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s3
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s3
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions3
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s3
             ' "minzoom="
             Posicion = InStr(Linea, "minzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -632,24 +632,24 @@ label1s3:
                 CheckBox5.Checked = True
             End If
 siguientelinea1s3:
-            Linea = rameras2s.ReadLine
+            Linea = camaras2s.ReadLine
         Loop
-label2s3:
-        rameras2s.Close()
+finseccions3:
+        camaras2s.Close()
 
-        Linea = rameras8s.ReadLine
+        Linea = camaras8s.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s4
-            Linea = rameras8s.ReadLine
+            If Posicion <> 0 Then GoTo enseccions4
+            Linea = camaras8s.ReadLine
         Loop
-label1s4:
-        Linea = rameras8s.ReadLine
+enseccions4:
+        Linea = camaras8s.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s4
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s4
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions4
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s4
             'maxzoom=;
             Posicion = InStr(Linea, "maxzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -664,24 +664,24 @@ label1s4:
                 CheckBox6.Checked = True
             End If
 siguientelinea1s4:
-            Linea = rameras8s.ReadLine
+            Linea = camaras8s.ReadLine
         Loop
-label2s4:
-        rameras8s.Close()
+finseccions4:
+        camaras8s.Close()
 
-        Linea = rameras8ns.ReadLine
+        Linea = camaras8ns.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s5
-            Linea = rameras8ns.ReadLine
+            If Posicion <> 0 Then GoTo enseccions5
+            Linea = camaras8ns.ReadLine
         Loop
-label1s5:
-        Linea = rameras8ns.ReadLine
+enseccions5:
+        Linea = camaras8ns.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s5
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s5
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions5
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s5
             'minangle=      
             Posicion = InStr(Linea, "minangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -696,24 +696,24 @@ label1s5:
                 CheckBox7.Checked = True
             End If
 siguientelinea1s5:
-            Linea = rameras8ns.ReadLine
+            Linea = camaras8ns.ReadLine
         Loop
-label2s5:
-        rameras8ns.Close()
+finseccions5:
+        camaras8ns.Close()
 
-        Linea = rameras11v.ReadLine
+        Linea = camaras11v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s6
-            Linea = rameras11v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions6
+            Linea = camaras11v.ReadLine
         Loop
-label1s6:
-        Linea = rameras11v.ReadLine
+enseccions6:
+        Linea = camaras11v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s6
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s6
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions6
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s6
             'maxangle=  
             Posicion = InStr(Linea, "maxangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -728,24 +728,24 @@ label1s6:
                 CheckBox8.Checked = True
             End If
 siguientelinea1s6:
-            Linea = rameras11v.ReadLine
+            Linea = camaras11v.ReadLine
         Loop
-label2s6:
-        rameras11v.Close()
+finseccions6:
+        camaras11v.Close()
 
-        Linea = rameras12vv.ReadLine
+        Linea = camaras12vv.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s7
-            Linea = rameras12vv.ReadLine
+            If Posicion <> 0 Then GoTo enseccions7
+            Linea = camaras12vv.ReadLine
         Loop
-label1s7:
-        Linea = rameras12vv.ReadLine
+enseccions7:
+        Linea = camaras12vv.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s7
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s7
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions7
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s7
             'defaultzoom3d= 
             Posicion = InStr(Linea, "defaultzoom3d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -760,25 +760,25 @@ label1s7:
                 CheckBox9.Checked = True
             End If
 siguientelinea1s7:
-            Linea = rameras12vv.ReadLine
+            Linea = camaras12vv.ReadLine
         Loop
-label2s7:
-        rameras12vv.Close()
+finseccions7:
+        camaras12vv.Close()
 
         '********************************************************************************************************
-        Linea = rameras2v.ReadLine
+        Linea = camaras2v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s8
-            Linea = rameras2v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions8
+            Linea = camaras2v.ReadLine
         Loop
-label1s8:
-        Linea = rameras2v.ReadLine
+enseccions8:
+        Linea = camaras2v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s8
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s8
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions8
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s8
             ' defaultangle=  
             Posicion = InStr(Linea, "defaultangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -793,24 +793,24 @@ label1s8:
                 CheckBox10.Checked = True
             End If
 siguientelinea1s8:
-            Linea = rameras2v.ReadLine
+            Linea = camaras2v.ReadLine
         Loop
-label2s8:
-        rameras2v.Close()
+finseccions8:
+        camaras2v.Close()
 
-        Linea = rameras4v.ReadLine
+        Linea = camaras4v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s9
-            Linea = rameras4v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions9
+            Linea = camaras4v.ReadLine
         Loop
-label1s9:
-        Linea = rameras4v.ReadLine
+enseccions9:
+        Linea = camaras4v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s9
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s9
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions9
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s9
             ' angleoffset=    
             Posicion = InStr(Linea, "angleoffset=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -825,25 +825,25 @@ label1s9:
                 CheckBox11.Checked = True
             End If
 siguientelinea1s9:
-            Linea = rameras4v.ReadLine
+            Linea = camaras4v.ReadLine
         Loop
-label2s9:
-        rameras4v.Close()
+finseccions9:
+        camaras4v.Close()
 
         '*****************************************************************************************
-        Linea = rameras13nv.ReadLine
+        Linea = camaras13nv.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s10
-            Linea = rameras13nv.ReadLine
+            If Posicion <> 0 Then GoTo enseccions10
+            Linea = camaras13nv.ReadLine
         Loop
-label1s10:
-        Linea = rameras13nv.ReadLine
+enseccions10:
+        Linea = camaras13nv.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s10
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s10
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions10
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s10
             ' speedzoom=     
             Posicion = InStr(Linea, "speedzoom=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -858,24 +858,24 @@ label1s10:
                 If Linea = "0" Then CheckBox12n.Checked = True
             End If
 siguientelinea1s10:
-            Linea = rameras13nv.ReadLine
+            Linea = camaras13nv.ReadLine
         Loop
-label2s10:
-        rameras13nv.Close()
+finseccions10:
+        camaras13nv.Close()
 
-        Linea = rameras6v.ReadLine
+        Linea = camaras6v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s11
-            Linea = rameras6v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions11
+            Linea = camaras6v.ReadLine
         Loop
-label1s11:
-        Linea = rameras6v.ReadLine
+enseccions11:
+        Linea = camaras6v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s11
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s11
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions11
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s11
             ' speedangle=      
             Posicion = InStr(Linea, "speedangle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -890,25 +890,25 @@ label1s11:
                 If Linea = "0" Then CheckBox13n.Checked = True
             End If
 siguientelinea1s11:
-            Linea = rameras6v.ReadLine
+            Linea = camaras6v.ReadLine
         Loop
-label2s11:
-        rameras6v.Close()
+finseccions11:
+        camaras6v.Close()
 
         '***************************************************************************************************************
-        Linea = rameras13v.ReadLine
+        Linea = camaras13v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s12
-            Linea = rameras13v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions12
+            Linea = camaras13v.ReadLine
         Loop
-label1s12:
-        Linea = rameras13v.ReadLine
+enseccions12:
+        Linea = camaras13v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s12
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s12
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions12
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s12
             ' overview_enabled=     
             Posicion = InStr(Linea, "overview_enabled=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -923,24 +923,24 @@ label1s12:
                 If Linea = "0" Then CheckBox14n.Checked = True
             End If
 siguientelinea1s12:
-            Linea = rameras13v.ReadLine
+            Linea = camaras13v.ReadLine
         Loop
-label2s12:
-        rameras13v.Close()
+finseccions12:
+        camaras13v.Close()
 
-        Linea = rameras9v.ReadLine
+        Linea = camaras9v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s13
-            Linea = rameras9v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions13
+            Linea = camaras9v.ReadLine
         Loop
-label1s13:
-        Linea = rameras9v.ReadLine
+enseccions13:
+        Linea = camaras9v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s13
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s13
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions13
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s13
             'overview_distance=
             Posicion = InStr(Linea, "overview_distance=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -955,24 +955,24 @@ label1s13:
                 CheckBox15.Checked = True
             End If
 siguientelinea1s13:
-            Linea = rameras9v.ReadLine
+            Linea = camaras9v.ReadLine
         Loop
-label2s13:
-        rameras9v.Close()
+finseccions13:
+        camaras9v.Close()
 
-        Linea = rameras11vv.ReadLine
+        Linea = camaras11vv.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s14
-            Linea = rameras11vv.ReadLine
+            If Posicion <> 0 Then GoTo enseccions14
+            Linea = camaras11vv.ReadLine
         Loop
-label1s14:
-        Linea = rameras11vv.ReadLine
+enseccions14:
+        Linea = camaras11vv.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s14
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s14
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions14
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s14
             ' overview_zoom3d=   
             Posicion = InStr(Linea, "overview_zoom3d=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -987,24 +987,24 @@ label1s14:
                 CheckBox16.Checked = True
             End If
 siguientelinea1s14:
-            Linea = rameras11vv.ReadLine
+            Linea = camaras11vv.ReadLine
         Loop
-label2s14:
-        rameras11vv.Close()
+finseccions14:
+        camaras11vv.Close()
 
-        Linea = rameras12v.ReadLine
+        Linea = camaras12v.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera" & variable & "]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s15
-            Linea = rameras12v.ReadLine
+            If Posicion <> 0 Then GoTo enseccions15
+            Linea = camaras12v.ReadLine
         Loop
-label1s15:
-        Linea = rameras12v.ReadLine
+enseccions15:
+        Linea = camaras12v.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s15
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s15
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions15
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s15
             ' overview_angle=  
             Posicion = InStr(Linea, "overview_angle=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -1019,10 +1019,10 @@ label1s15:
                 CheckBox17.Checked = True
             End If
 siguientelinea1s15:
-            Linea = rameras12v.ReadLine
+            Linea = camaras12v.ReadLine
         Loop
-label2s15:
-        rameras12v.Close()
+finseccions15:
+        camaras12v.Close()
 
 systxt:
         ' The intersection-zoom source is chosen on its own: rutrabajo2 if it exists, otherwise
@@ -1037,16 +1037,16 @@ systxt:
         Linea = systxt2.ReadLine
         Do While Not Linea Is Nothing
             Posicion = InStr(Linea, "[camera.intersection_zoom]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label1s16
+            If Posicion <> 0 Then GoTo enseccions16
             Linea = systxt2.ReadLine
         Loop
-label1s16:
+enseccions16:
         Linea = systxt2.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label2s16
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1s16
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccions16
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1s16
             'enabled=
             Posicion = InStr(Linea, "enabled=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -1061,12 +1061,12 @@ label1s16:
                 If Linea = "0" Then CheckBox18n.Checked = True
                 ' Unlike the camera keys, only the first enabled= line in the section is used; any
                 ' later one is never read.
-                GoTo label2s16
+                GoTo finseccions16
             End If
 siguientelinea1s16:
             Linea = systxt2.ReadLine
         Loop
-label2s16:
+finseccions16:
         systxt2.Close()
 
 systxt2:
@@ -1086,16 +1086,16 @@ systxt2:
             ' If this header is missing, the reader ends up at the end of the file and the loop
             ' below reads nothing.
             Posicion = InStr(Linea, "[camera.roundabout]", CompareMethod.Binary)
-            If Posicion <> 0 Then GoTo label3
+            If Posicion <> 0 Then GoTo enseccionrotonda
             Linea = systxt3.ReadLine
         Loop
-label3:
+enseccionrotonda:
         Linea = systxt3.ReadLine
         Do While Not Linea Is Nothing
-            d = InStr(Linea, "[", CompareMethod.Binary)
-            If d <> 0 Then GoTo label4
-            sufijo = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If sufijo = ";" Then GoTo siguientelinea1
+            Posicion2 = InStr(Linea, "[", CompareMethod.Binary)
+            If Posicion2 <> 0 Then GoTo finseccionrotonda
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then GoTo siguientelinea1
             'enabled=
             Posicion = InStr(Linea, "enabled=", CompareMethod.Binary)
             If Posicion <> 0 Then
@@ -1110,12 +1110,12 @@ label3:
                 If Linea = "0" Then CheckBox19n.Checked = True
                 ' As with the intersection zoom, the first enabled= line in the section decides
                 ' and the scan stops there.
-                GoTo label4
+                GoTo finseccionrotonda
             End If
 siguientelinea1:
             Linea = systxt3.ReadLine
         Loop
-label4:
+finseccionrotonda:
         systxt3.Close()
 
     End Sub
