@@ -30,12 +30,12 @@ Public Class Energia
         StreamRU3 = New StreamReader(ficherousar)
         Linea = StreamRU.ReadLine
         Do While Linea IsNot Nothing
-            Dim a As String
+            Dim prefijo As String
             ' The prefix up to the last semicolon equals ";" only when the line's single semicolon
             ' is its first character. Such lines are treated as commented out and skipped. Lines
             ' with no semicolon give an empty prefix and are parsed.
-            a = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If a = ";" Then
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then
             Else
                 Posicion = InStr(Linea, "backlight_day=") 'Devuelve la posición donde empieza
                 If Not Posicion = 0 Then
@@ -60,9 +60,9 @@ Public Class Energia
         StreamRU.Close()
         Linea = StreamRU1.ReadLine
         Do While Linea IsNot Nothing
-            Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If a = ";" Then
+            Dim prefijo As String
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then
             Else
                 Posicion = InStr(Linea, "backlight_night=") 'Devuelve la posición donde empieza
                 If Not Posicion = 0 Then
@@ -82,9 +82,9 @@ Public Class Energia
         StreamRU1.Close()
         Linea = StreamRU2.ReadLine
         Do While Linea IsNot Nothing
-            Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If a = ";" Then
+            Dim prefijo As String
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then
             Else
                 Posicion = InStr(Linea, "powermgm_state=") 'Devuelve la posición donde empieza
                 If Not Posicion = 0 Then
@@ -106,9 +106,9 @@ Public Class Energia
         StreamRU2.Close()
         Linea = StreamRU3.ReadLine
         Do While Linea IsNot Nothing
-            Dim a As String
-            a = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If a = ";" Then
+            Dim prefijo As String
+            prefijo = Mid(Linea, 1, InStrRev(Linea, ";"))
+            If prefijo = ";" Then
             Else
                 Posicion = InStr(Linea, "skip_suspend_process_all=") 'Devuelve la posición donde empieza
                 If Not Posicion = 0 Then

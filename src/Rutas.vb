@@ -89,7 +89,7 @@ Public Class Rutas
             ' starts with ";" and has no other ";". For ";app=\"x\"" this gives ";", so the line
             ' is skipped. A line with no ";" gives "", so it is processed.
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here1
+            If compara = ";" Then GoTo siguientelinea1
             ' Plain substring search, so any key name that ends in these letters matches as well.
             Posicion = InStr(Linea, "app=")
             If Posicion Then
@@ -103,7 +103,7 @@ Public Class Rutas
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox1.Text = Linea
             End If
-here1:
+siguientelinea1:
             Linea = app.ReadLine
         End While
         ' Closing each reader as soon as its key is done releases that handle before the next pass
@@ -113,7 +113,7 @@ here1:
         Linea = content.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here2
+            If compara = ";" Then GoTo siguientelinea2
             Posicion = InStr(Linea, "content=")
             If Posicion Then
                 ' Same cut as for app: "content=" is 8 characters, so +9 lands on the first
@@ -122,7 +122,7 @@ here1:
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox2.Text = Linea
             End If
-here2:
+siguientelinea2:
             Linea = content.ReadLine
         End While
         content.Close()
@@ -130,14 +130,14 @@ here2:
         Linea = data.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here3
+            If compara = ";" Then GoTo siguientelinea3
             Posicion = InStr(Linea, "data=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "data=") + 6)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox3.Text = Linea
             End If
-here3:
+siguientelinea3:
             Linea = data.ReadLine
         End While
         data.Close()
@@ -145,14 +145,14 @@ here3:
         Linea = sdcardpath.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here4
+            If compara = ";" Then GoTo siguientelinea4
             Posicion = InStr(Linea, "sdcardpath=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "sdcardpath=") + 12)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox4.Text = Linea
             End If
-here4:
+siguientelinea4:
             Linea = sdcardpath.ReadLine
         End While
         sdcardpath.Close()
@@ -160,7 +160,7 @@ here4:
         Linea = kmlpoi.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here5
+            If compara = ";" Then GoTo siguientelinea5
             Posicion = InStr(Linea, "kmlpoi=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "kmlpoi=") + 8)
@@ -169,7 +169,7 @@ here4:
                 ' follow the order of the keys.
                 ComboBox8.Text = Linea
             End If
-here5:
+siguientelinea5:
             Linea = kmlpoi.ReadLine
         End While
         kmlpoi.Close()
@@ -177,14 +177,14 @@ here5:
         Linea = kmlroute.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here6
+            If compara = ";" Then GoTo siguientelinea6
             Posicion = InStr(Linea, "kmlroute=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "kmlroute=") + 10)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox7.Text = Linea
             End If
-here6:
+siguientelinea6:
             Linea = kmlroute.ReadLine
         End While
         kmlroute.Close()
@@ -192,7 +192,7 @@ here6:
         Linea = user_car.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here7
+            If compara = ";" Then GoTo siguientelinea7
             Posicion = InStr(Linea, "user_car=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "user_car=") + 10)
@@ -201,7 +201,7 @@ here6:
                 ' shown even when it is not one of them.
                 ComboBox6.Text = Linea
             End If
-here7:
+siguientelinea7:
             Linea = user_car.ReadLine
         End While
         user_car.Close()
@@ -209,14 +209,14 @@ here7:
         Linea = tts_loq.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here8
+            If compara = ";" Then GoTo siguientelinea8
             Posicion = InStr(Linea, "tts_loq=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "tts_loq=") + 9)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox5.Text = Linea
             End If
-here8:
+siguientelinea8:
             Linea = tts_loq.ReadLine
         End While
         tts_loq.Close()
@@ -226,7 +226,7 @@ here8:
         Linea = secundario.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here9
+            If compara = ";" Then GoTo siguientelinea9
             ' "as_secondary_root=0" also matches inside "has_secondary_root=0", the key that
             ' Button1_Click writes.
             Posicion = InStr(Linea, "as_secondary_root=0")
@@ -235,7 +235,7 @@ here8:
             ' has_secondary_root="0".
             Posicion1 = InStr(Linea, "as_secondary_root=" & Chr(34) & "0" & Chr(34))
             If Posicion1 Then CheckBox11.Checked = True
-here9:
+siguientelinea9:
             Linea = secundario.ReadLine
         End While
         secundario.Close()
@@ -243,14 +243,14 @@ here9:
         Linea = tts_nua.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here10
+            If compara = ";" Then GoTo siguientelinea10
             Posicion = InStr(Linea, "tts_nua_v5=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "tts_nua_v5=") + 12)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox9.Text = Linea
             End If
-here10:
+siguientelinea10:
             Linea = tts_nua.ReadLine
         End While
         tts_nua.Close()
@@ -258,14 +258,14 @@ here10:
         Linea = radares.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here11
+            If compara = ";" Then GoTo siguientelinea11
             Posicion = InStr(Linea, "speedcam=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "speedcam=") + 10)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox11.Text = Linea
             End If
-here11:
+siguientelinea11:
             Linea = radares.ReadLine
         End While
         radares.Close()
@@ -273,14 +273,14 @@ here11:
         Linea = maps.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here12
+            If compara = ";" Then GoTo siguientelinea12
             Posicion = InStr(Linea, "maps=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "maps=") + 6)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox13.Text = Linea
             End If
-here12:
+siguientelinea12:
             Linea = maps.ReadLine
         End While
         maps.Close()
@@ -288,7 +288,7 @@ here12:
         Linea = buildings.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here13
+            If compara = ";" Then GoTo siguientelinea13
             Posicion = InStr(Linea, "buildings=")
             If Posicion Then
                 ' buildings is the one key whose value may come without quotes. With quotes, +11
@@ -304,7 +304,7 @@ here12:
                 End If
                 ComboBox14.Text = Linea
             End If
-here13:
+siguientelinea13:
             Linea = buildings.ReadLine
         End While
         buildings.Close()
@@ -312,14 +312,14 @@ here13:
         Linea = lang.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here14
+            If compara = ";" Then GoTo siguientelinea14
             Posicion = InStr(Linea, "lang=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "lang=") + 6)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox16.Text = Linea
             End If
-here14:
+siguientelinea14:
             Linea = lang.ReadLine
         End While
         lang.Close()
@@ -329,14 +329,14 @@ here14:
         Linea = skin.ReadLine
         While Not Linea Is Nothing
             compara = Mid(Linea, 1, InStrRev(Linea, ";"))
-            If compara = ";" Then GoTo here15
+            If compara = ";" Then GoTo siguientelinea15
             Posicion = InStr(Linea, "skin=")
             If Posicion Then
                 Linea = Mid(Linea, InStrRev(Linea, "skin=") + 6)
                 Linea = Mid(Linea, 1, InStrRev(Linea, Chr(34)) - 1)
                 ComboBox17.Text = Linea
             End If
-here15:
+siguientelinea15:
             Linea = skin.ReadLine
         End While
         skin.Close()

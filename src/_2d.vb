@@ -112,24 +112,24 @@ Public Class _2d
     ''' </summary>
     Private Sub _2d_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim Miselida As Integer
+        Dim HayFichero As Integer
         Dim RutaCarga As String = Nothing
         Dim Primero As String
 
         If System.IO.File.Exists(rutrabajo) Then
             RutaCarga = rutrabajo
-            Miselida = 1
+            HayFichero = 1
 
         ElseIf System.IO.File.Exists(rusystxt) Then
             RutaCarga = rusystxt
-            Miselida = 1
+            HayFichero = 1
 
         End If
 
 
         ' Each reader below scans the whole file for a single key. When a key appears more than
         ' once, the last uncommented line wins, because each match overwrites the control.
-        If Miselida = 1 Then
+        If HayFichero = 1 Then
 
             Dim lectura2 As New StreamReader(RutaCarga)
             Dim lectura3 As New StreamReader(RutaCarga)
