@@ -354,15 +354,15 @@ siguientelinea15:
             Dim msgboxvb2 As MsgBoxResult
             Dim msgboxvb3 As MsgBoxResult
             If Idioma = 5 Then
-                msgboxvb1 = MsgBox("La ruta de la aplicación no debería dejarse vacía." & Chr(13) & Chr(10) & "¿Estás seguro que quieres continuar?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Ruta no declarada")
+                msgboxvb1 = MsgBox("La ruta de la aplicación no debería dejarse vacía." & vbCrLf & "¿Estás seguro que quieres continuar?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Ruta no declarada")
                 If msgboxvb1 = vbNo Then Exit Sub
             End If
             If Idioma = 0 Then
-                msgboxvb2 = MsgBox("The path of the application should not be empty." & Chr(13) & Chr(10) & "Are you sure you want to continue?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Path empty")
+                msgboxvb2 = MsgBox("The path of the application should not be empty." & vbCrLf & "Are you sure you want to continue?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Path empty")
                 If msgboxvb2 = vbNo Then Exit Sub
             End If
             If Idioma = 1 Then
-                msgboxvb3 = MsgBox("Le chemin de la application ne devrait pas être vide." & Chr(13) & Chr(10) & "Etes-vous sûr de vouloir continuer?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Pas de chemin")
+                msgboxvb3 = MsgBox("Le chemin de la application ne devrait pas être vide." & vbCrLf & "Etes-vous sûr de vouloir continuer?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Pas de chemin")
                 If msgboxvb3 = vbNo Then Exit Sub
             End If
         End If
