@@ -1977,7 +1977,7 @@ salir:
             ' A missing file jumps to the label below, which creates one.
             If IO.File.Exists(rutatmp) Then
             Else
-                GoTo Salir
+                GoTo CrearFichero
             End If
             Dim objreader2 As New System.IO.StreamReader(rutatmp)
             ' The whole file is held in memory, the file is deleted and then rewritten from that
@@ -2014,7 +2014,7 @@ salir:
             Exit Sub
 ' Reached only when warning.tmp did not exist: a new file gets the [warning] header and
 ' warn_distances commented with an empty quoted value.
-Salir:
+CrearFichero:
             objwriter = New System.IO.StreamWriter(rutatmp, False)
             objwriter.WriteLine("[warning]")
             objwriter.WriteLine(";warn_distances=" & Chr(34) & Chr(34))
